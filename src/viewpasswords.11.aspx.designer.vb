@@ -328,5 +328,18 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         parser.AddParsedSubObject(linkLiteral)
     End Sub
 
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control482() As GridTemplateColumn
+        Dim column As New GridTemplateColumn()
+        column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control483), Nothing)
+        column.UniqueName = "URL"
+        column.DataField = "URL"
+        column.SortExpression = "URL"
+        column.HeaderText = "URL"
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
+        Return column
+    End Function
+
 End Class
 End Namespace

@@ -13,6 +13,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control510() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
+        __ctrl.TemplateControl = Me
+        __ctrl.SetStaticString(0, vbCrLf & "                                                ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control510
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 138077, 239, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control509() As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         __ctrl.TemplateControl = Me
@@ -22,6 +33,338 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 138009, 313, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control488() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 133502, 50, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control490() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(1, 1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control490
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 134228, 38, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control490(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, System.Convert.ToString(MaskPassword(Me.Eval("Password").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control489() As System.Web.UI.WebControls.LinkButton
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.CssClass = "wordwrap"
+        __ctrl.ID = "MaskedPasswordButton"
+        __ctrl.ToolTip = "Click to Show or Hide Password"
+        __ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control490()
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control489
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 133552, 731, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBinding__control489(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.WebControls.LinkButton = CType(sender, System.Web.UI.WebControls.LinkButton)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("hiddenValues", System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), "", MaskPassword(Me.Eval("Password").ToString()), GetPasswordStrengthText2(Me.Eval("Password").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control491() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(4, 3)
+        __ctrl.SetStaticString(0, vbCrLf & "                                                <div id=""d_clip_container"" style=""display: ")
+        __ctrl.SetStaticString(1, ";"">" & vbCrLf & "                                                    <div class=""multiple"" id='")
+        __ctrl.SetStaticString(2, "' clipValue="""" commandargument=""")
+        __ctrl.SetStaticString(3, """ title=""Copy password to clipboard""></div>" & vbCrLf & "                                            ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control491
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 134283, 455, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control491(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "Password").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("Password").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control487() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.TemplateControl = Me
+        __ctrl.ID = "ProvideAccessReasonFalseDiv"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control488()
+        Dim __ctrl2 As System.Web.UI.WebControls.LinkButton
+        Dim __ctrl3 As System.Web.UI.DataBoundLiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        __ctrl2 = Me.__BuildControl__control489()
+        __parser.AddParsedSubObject(__ctrl2)
+        __ctrl3 = Me.__BuildControl__control491()
+        __parser.AddParsedSubObject(__ctrl3)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control487
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 133349, 1395, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBinding__control487(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.HtmlControls.HtmlGenericControl = CType(sender, System.Web.UI.HtmlControls.HtmlGenericControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.Visible = CBool(IIf(Session("ProvideAccessReason") = "True", "False", "True"))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control493() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 135085, 50, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control495() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(1, 1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control495
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 135757, 38, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control495(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, System.Convert.ToString(MaskPassword(Me.Eval("Password").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control494() As System.Web.UI.WebControls.LinkButton
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.CssClass = "wordwrap"
+        __ctrl.ID = "MaskedPasswordButton2"
+        __ctrl.ToolTip = "Click to Show or Hide Password"
+        __ctrl.OnClientClick = "ProvideAccessReason(this.id, 'View'); return false;"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control495()
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control494
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 135135, 677, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBinding__control494(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.WebControls.LinkButton = CType(sender, System.Web.UI.WebControls.LinkButton)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("hiddenValues", System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), "", MaskPassword(Me.Eval("Password").ToString()), GetPasswordStrengthText2(Me.Eval("Password").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control496() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(3, 2)
+        __ctrl.SetStaticString(0, vbCrLf & "                                                <div class=""multiple2"" id=""")
+        __ctrl.SetStaticString(1, """ hiddenValues=""")
+        __ctrl.SetStaticString(2, """ title=""Copy password to clipboard"" onclick=""ProvideAccessReason(this.id, 'Copy'); return false;"">" & vbCrLf & "                                            ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control496
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 135812, 480, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control496(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control492() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.TemplateControl = Me
+        __ctrl.ID = "ProvideAccessReasonTrueDiv"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control493()
+        Dim __ctrl2 As System.Web.UI.WebControls.LinkButton
+        Dim __ctrl3 As System.Web.UI.DataBoundLiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        __ctrl2 = Me.__BuildControl__control494()
+        __parser.AddParsedSubObject(__ctrl2)
+        __ctrl3 = Me.__BuildControl__control496()
+        __parser.AddParsedSubObject(__ctrl3)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control492
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 134933, 1365, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBinding__control492(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.HtmlControls.HtmlGenericControl = CType(sender, System.Web.UI.HtmlControls.HtmlGenericControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.Visible = CBool(IIf(Session("ProvideAccessReason") = "True", "True", "False"))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control498() As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
+        __ctrl.SetStaticString(0, vbCrLf & "                                               ")
+        __ctrl.SetStaticString(1, "  " & vbCrLf & "                                                ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control498
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 136446, 303, False})
+        Return __ctrl
+    End Function
+
+    Public Sub __DataBind__control498(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "Password").ToString()) = "", "&nbsp;", MaskPassword(Me.Eval("Password").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control499() As System.Web.UI.WebControls.Image
+        Dim __ctrl As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MaskImage"
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.ImageUrl = "/images/black-mask-16.png"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: text-top;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "This password is intentially masked and hidden from all users.")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 136749, 201, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control500() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                               ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 136950, 49, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control497() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.TemplateControl = Me
+        __ctrl.ID = "PasswordHidden"
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control498()
+        Dim __ctrl2 As System.Web.UI.WebControls.Image
+        Dim __ctrl3 As System.Web.UI.LiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        __ctrl2 = Me.__BuildControl__control499()
+        __parser.AddParsedSubObject(__ctrl2)
+        __ctrl3 = Me.__BuildControl__control500()
+        __parser.AddParsedSubObject(__ctrl3)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 136406, 599, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control502() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                Checked Out&nbsp;&nbsp;")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137106, 73, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control503() As System.Web.UI.WebControls.ImageButton
+        Dim __ctrl As System.Web.UI.WebControls.ImageButton = New System.Web.UI.WebControls.ImageButton()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "CheckedOutImage"
+        __ctrl.ImageUrl = "/images/white-info-16.png"
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0, System.Web.UI.WebControls.UnitType.Pixel)
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: text-top;")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137179, 173, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control504() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137352, 50, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control505() As Telerik.Web.UI.RadToolTip
+        Dim __ctrl As Telerik.Web.UI.RadToolTip = New Telerik.Web.UI.RadToolTip()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "CheckedOutToolTip"
+        __ctrl.TargetControlID = "CheckedOutImage"
+        __ctrl.CssClass = "NotesRadToolTip"
+        __ctrl.RelativeTo = Telerik.Web.UI.ToolTipRelativeDisplay.Element
+        __ctrl.Position = Telerik.Web.UI.ToolTipPosition.BottomCenter
+        __ctrl.Skin = "Silk"
+        __ctrl.Sticky = True
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137402, 246, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control506() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137648, 46, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control501() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.TemplateControl = Me
+        __ctrl.ID = "PasswordCheckedOut"
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control502()
+        Dim __ctrl2 As System.Web.UI.WebControls.ImageButton
+        Dim __ctrl3 As System.Web.UI.LiteralControl
+        Dim __ctrl4 As Telerik.Web.UI.RadToolTip
+        Dim __ctrl5 As System.Web.UI.LiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        __ctrl2 = Me.__BuildControl__control503()
+        __parser.AddParsedSubObject(__ctrl2)
+        __ctrl3 = Me.__BuildControl__control504()
+        __parser.AddParsedSubObject(__ctrl3)
+        __ctrl4 = Me.__BuildControl__control505()
+        __parser.AddParsedSubObject(__ctrl4)
+        __ctrl5 = Me.__BuildControl__control506()
+        __parser.AddParsedSubObject(__ctrl5)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137062, 638, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control508() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                Requires Checkout" & vbCrLf & "                                            ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137842, 113, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control507() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.TemplateControl = Me
+        __ctrl.ID = "PasswordRequiresCheckOut"
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control508()
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(__ctrl1)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 137792, 169, False})
         Return __ctrl
     End Function
 

@@ -232,7 +232,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control634(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Activity").ToString()), Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Activity").ToString()), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <DebuggerNonUserCode>
@@ -274,7 +274,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control638(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Description")), Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("Description")), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <DebuggerNonUserCode>
@@ -302,7 +302,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control639(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As LinkButton = CType(sender, LinkButton)
         Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordID"), Me.Eval("PasswordListID")), Globalization.CultureInfo.CurrentCulture)
+        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordID"), Me.Eval("PasswordListID")), System.Globalization.CultureInfo.CurrentCulture)
         target.Visible = CBool(IIf(DataBinder.Eval(Container.DataItem, "PasswordID").ToString() = "", "False", "True"))
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control645(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As LinkButton = CType(sender, LinkButton)
         Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordID"), Me.Eval("PasswordListID")), Globalization.CultureInfo.CurrentCulture)
+        target.CommandArgument = Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordID"), Me.Eval("PasswordListID")), System.Globalization.CultureInfo.CurrentCulture)
         target.Visible = CBool(IIf(DataBinder.Eval(Container.DataItem, "PasswordID").ToString() = "", "False", "True"))
     End Sub
 

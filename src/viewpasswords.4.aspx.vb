@@ -107,11 +107,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         linkStart.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
     End Sub
 
-    Private Shared Function EncodeForScriptHref(ByVal value As Object) As String
-        Dim text As String = Convert.ToString(value, CultureInfo.CurrentCulture)
-        Return HttpUtility.HtmlAttributeEncode(HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
-    End Function
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control323() As Image
         Dim launchImage As New Image()

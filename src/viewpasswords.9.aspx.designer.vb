@@ -3,6 +3,139 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Inherits Global.passwords_Shared_viewpasswords
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control393() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+        __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
+        __ctrl.TemplateControl = Me
+        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control393
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 106763, 219, false})
+        Return __ctrl
+    End Function
+    
+    Public Sub __DataBind__control393(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim target As System.Web.UI.DataBoundLiteralControl
+        target = CType(sender,System.Web.UI.DataBoundLiteralControl)
+        Dim Container As Telerik.Web.UI.GridItem
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField7").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control392(ByVal __ctrl As Global.System.Web.UI.Control)
+        Dim GenericField7LiteralControl As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control393
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(GenericField7LiteralControl)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control391() As Global.Telerik.Web.UI.GridTemplateColumn
+        Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+        __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
+        __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control392), Nothing)
+        __ctrl.DataField = "GenericField7"
+        __ctrl.UniqueName = "GenericField7"
+        __ctrl.SortExpression = "GenericField7"
+        __ctrl.HeaderText = "Field 7"
+        __ctrl.DataType = GetType(String)
+        __ctrl.AutoPostBackOnFilter = true
+        __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+        Return __ctrl
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control396() As Global.System.Web.UI.LiteralControl
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.TemplateControl = Me
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 107429, 46, true})
+        Return __ctrl
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control398() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+        __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(1, 1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control398
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 108270, 51, false})
+        Return __ctrl
+    End Function
+    
+    Public Sub __DataBind__control398(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim target As System.Web.UI.DataBoundLiteralControl
+        target = CType(sender,System.Web.UI.DataBoundLiteralControl)
+        Dim Container As Telerik.Web.UI.GridItem
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, Global.System.Convert.ToString(MaskPassword(Me.Eval("GenericField7").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control397() As Global.System.Web.UI.WebControls.LinkButton
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
+        __ctrl.TemplateControl = Me
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MaskedGenericField7Button"
+        __ctrl.CssClass = "wordwrap"
+        __ctrl.ToolTip = "Click to Show or Hide Password"
+        __ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
+        CType(__ctrl,Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
+        Dim MaskedGenericField7ButtonLiteralControl As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control398
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(MaskedGenericField7ButtonLiteralControl)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control397
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 107475, 863, false})
+        Return __ctrl
+    End Function
+    
+    Public Sub __DataBinding__control397(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim target As System.Web.UI.WebControls.LinkButton
+        target = CType(sender,System.Web.UI.WebControls.LinkButton)
+        Dim Container As Telerik.Web.UI.GridItem
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        CType(target,Global.System.Web.UI.IAttributeAccessor).SetAttribute("hiddenValues", Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Me.Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString), "", MaskPassword(Me.Eval("GenericField7").ToString), GetPasswordStrengthText2(Me.Eval("GenericField7").ToString), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.Visible = CBool(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) = "", "false", "true"))
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control399() As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+        __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(4, 3)
+        __ctrl.TemplateControl = Me
+        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <div id=""d_clip_container"" style=""display: ")
+        __ctrl.SetStaticString(1, ";"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <div class=""multiple"" id='")
+        __ctrl.SetStaticString(2, "' clipValue="""" commandargument=""")
+        __ctrl.SetStaticString(3, """ title=""Copy password to clipboard""></div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control399
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 108338, 650, false})
+        Return __ctrl
+    End Function
+    
+    Public Sub __DataBind__control399(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim target As System.Web.UI.DataBoundLiteralControl
+        target = CType(sender,System.Web.UI.DataBoundLiteralControl)
+        Dim Container As Telerik.Web.UI.GridItem
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, Global.System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField7").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(2, Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField7Password", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString), Me.Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control395(ByVal __ctrl As Global.System.Web.UI.Control)
+        Dim LiteralControlGen7 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control396
+        Dim MaskedGenericField7Button As Global.System.Web.UI.WebControls.LinkButton
+        Dim LiteralControlGen7Password As Global.System.Web.UI.DataBoundLiteralControl
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(LiteralControlGen7)
+        MaskedGenericField7Button = Me.__BuildControl__control397
+        __parser.AddParsedSubObject(MaskedGenericField7Button)
+        LiteralControlGen7Password = Me.__BuildControl__control399
+        __parser.AddParsedSubObject(LiteralControlGen7Password)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control394() As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
