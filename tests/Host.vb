@@ -3,9 +3,9 @@
 Public Class Host
     Implements IDisposable
 
-    Public Const Port As Integer = 8650
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("TEST_PORT"), "8650"))
     Public Shared ReadOnly Root As String = System.IO.Path.GetFullPath(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
-    Public Shared ReadOnly Database As String = System.IO.Path.Combine(Root, ".run", "test.db")
+    Public Shared ReadOnly Database As String = System.IO.Path.Combine(Root, ".run", "test" & Port & ".db")
     Private ReadOnly pids As String
 
     Public Sub New()
