@@ -37,7 +37,12 @@ Public Class Host
 
     ' Runs SQL on the test database, for a test's own data and for reading what a job changed.
     Public Shared Function Sql(ByVal statement As String) As String
-        Return Shell("sqlite3 '" & Database & "' " & """" & statement.Replace("""", "\""") & """").Trim()
+        Dim p As Process = Process.Start(New ProcessStartInfo("sqlite3", "'" & Database & "'") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        p.StandardInput.WriteLine(statement & ";")
+        p.StandardInput.Close()
+        Dim output As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return output.Trim()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

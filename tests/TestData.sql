@@ -19,3 +19,9 @@ INSERT INTO Auditing (AuditDate, UserID, PasswordID, PasswordListID, Activity, D
     (datetime('now', 'localtime', '-2 days'), 'max', 1, 1, 'Password Updated', 'Max updated Mail Server'),
     (datetime('now', 'localtime', '-40 days'), 'max', 2, 1, 'Password Updated', 'An old change of Web Server'),
     (datetime('now', 'localtime', '-1 days'), 'ann', 4, 2, 'Password Viewed', 'Ann viewed Ann Key');
+-- List 3 has twelve passwords (more than one page of ten, also after one is deleted); list 4 is there to be deleted.
+INSERT INTO PasswordLists (PasswordListID, PasswordList) VALUES (3, 'Many'), (4, 'Doomed');
+INSERT INTO PasswordListPermissions (PasswordListID, UserID, Permission) VALUES (3, 'ann', 'A'), (4, 'ann', 'A');
+INSERT INTO Passwords (PasswordListID, Title, Password) VALUES
+    (3, 'Many 01', 'a'), (3, 'Many 02', 'b'), (3, 'Many 03', 'c'), (3, 'Many 04', 'd'), (3, 'Many 05', 'e'), (3, 'Many 06', 'f'),
+    (3, 'Many 07', 'g'), (3, 'Many 08', 'h'), (3, 'Many 09', 'i'), (3, 'Many 10', 'j'), (3, 'Many 11', 'k'), (3, 'Many 12', 'l');
