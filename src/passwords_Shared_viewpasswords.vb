@@ -135,10 +135,24 @@ Partial Public Class passwords_Shared_viewpasswords
             row("HeartbeatImage") = StatusImage(row("HeartbeatStatus").ToString())
             row("HeartbeatTooltip") = Server.HtmlEncode(row("HeartbeatMessage").ToString())
         Next
-        RadGrid1.DataSource = rows
-        ClearFilterButton2.Style("display") = If(search = "", "none", "inline")
         ShowCharts(rows)
+        For Each row As DataRow In rows.Select()
+            If StrengthFilter <> "" AndAlso StrengthText(CInt(row("PasswordStrength"))) <> StrengthFilter Then row.Delete()
+        Next
+        rows.AcceptChanges()
+        RadGrid1.DataSource = rows
+        ClearFilterButton2.Style("display") = If(search = "" AndAlso StrengthFilter = "", "none", "inline")
     End Sub
+
+    ' The strength category that a click on the strength chart narrows the passwords to.
+    Protected Property StrengthFilter As String
+        Get
+            Return CStr(If(ViewState("StrengthFilter"), ""))
+        End Get
+        Set(ByVal value As String)
+            ViewState("StrengthFilter") = value
+        End Set
+    End Property
 
     Private Shared Function StatusImage(ByVal status As String) As String
         Return If(status = "Success", "/images/yes.png", If(status = "Failed", "/images/no.png", "~/images/spacer.gif"))
@@ -165,7 +179,7 @@ Partial Public Class passwords_Shared_viewpasswords
         CType(item.FindControl("RadToolTip1"), Telerik.Web.UI.RadToolTip).Text = Server.HtmlEncode(row("Notes").ToString()).Replace(vbLf, "<br />")
         Dim menu As Telerik.Web.UI.RadMenu = CType(item.FindControl("RadMenu1"), Telerik.Web.UI.RadMenu)
         For Each menuItem As Telerik.Web.UI.RadMenuItem In menu.Items(0).Items
-            If menuItem.Text.Contains("Link") Then menuItem.Visible = Not IsDBNull(row("LinkID"))
+            If menuItem.Text.ToLower().Contains("link") Then menuItem.Visible = Not IsDBNull(row("LinkID"))
         Next
     End Sub
 
@@ -234,12 +248,6 @@ Partial Public Class passwords_Shared_viewpasswords
         ClientScript.RegisterStartupScript(Me.GetType(), "OpenScreen", "OpenAddEditPasswordWindow('" & HttpUtility.JavaScriptStringEncode(url) & "', 900, 650);", True)
     End Sub
 
-    Protected Sub RadMenu1_ItemClick(ByVal sender As Object, ByVal e As Telerik.Web.UI.RadMenuEventArgs)
-    End Sub
-
-    Protected Sub AddAuditEvent(ByVal sender As Object, ByVal e As System.EventArgs)
-    End Sub
-
 #End Region
 
 #Region "Search, filters, layout and list actions"
@@ -251,6 +259,7 @@ Partial Public Class passwords_Shared_viewpasswords
 
     Private Sub EraseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EraseButton.Click, ClearFilterButton2.Click
         RadComboBox1.Text = ""
+        StrengthFilter = ""
         RadGrid1.Rebind()
     End Sub
 
