@@ -53,3 +53,7 @@ INSERT INTO Passwords (PasswordID, PasswordListID, Title, UserName, Description,
     (710, 70, 'Kappa Host', 'kappa', '', NULL, 'kappa-710', NULL, NULL, 0, NULL);
 INSERT INTO PasswordPermissions (PasswordID, UserID, Permission) VALUES (705, 'ann', 'A'), (705, 'max', 'M'), (705, 'val', 'V'), (706, 'ann', 'A');
 INSERT INTO Documents (PasswordID, DocumentName) VALUES (705, 'Fish manual');
+-- Aut has every automatic re-mask setting, so the page writes all of its optional script segments.
+INSERT INTO Users (UserID, DisplayName, AutoHidePasswords, AutoHidePasswordsComplexity, AutoHidePasswordsLength) VALUES
+    ('aut', 'Aut Hide', '30', 'True', 'True');
+INSERT INTO PasswordListPermissions (PasswordListID, UserID, Permission) VALUES (3, 'aut', 'V'), (3, 'val', 'V');
