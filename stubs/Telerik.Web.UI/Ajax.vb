@@ -53,8 +53,6 @@ Namespace Telerik.Web.UI
         Inherits RadAjaxControl
         Implements IPostBackEventHandler
         Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection
-        ' Scripts to run once the page has loaded (registered as startup scripts).
-        Public ReadOnly Property ResponseScripts As New List(Of String)
         Public Event AjaxRequest As RadAjaxControlAjaxRequestEventHandler
 
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
@@ -64,9 +62,6 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             Shim.Register(Page)
-            For i = 0 To ResponseScripts.Count - 1
-                Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), "rs" & i, ResponseScripts(i), True)
-            Next
         End Sub
 
         Protected Overrides Sub Render(w As HtmlTextWriter)

@@ -1,7 +1,7 @@
 ' Stands in for Telerik.Web.UI (which cannot be had here): the grid. Raises NeedDataSource whenever it needs rows
 ' (in Load on every request, after Rebind(), page, sort and page size changes), builds one GridDataItem per row of
 ' the current page with each column's template bound in it, renders a table with sort links and a Prev/Next
-' pager, and raises ItemCreated, ItemDataBound and ItemCommand (commands bubbled from the templates).
+' pager, and raises ItemDataBound and ItemCommand (commands bubbled from the templates).
 
 Namespace Telerik.Web.UI
     Public Enum GridKnownFunction
@@ -276,7 +276,6 @@ Namespace Telerik.Web.UI
         ' DataTable, DataView or any IEnumerable; set it in NeedDataSource.
         Public Property DataSource As Object
         Public Event NeedDataSource As GridNeedDataSourceEventHandler
-        Public Event ItemCreated As GridItemEventHandler
         Public Event ItemDataBound As GridItemEventHandler
         Public Event ItemCommand As GridCommandEventHandler
 
@@ -403,7 +402,6 @@ Namespace Telerik.Web.UI
                     col.InitCell(cell, it)
                 Next
                 Controls.Add(it)
-                RaiseEvent ItemCreated(Me, New GridItemEventArgs(it))
                 it.DataBind()
                 tv.Items.Add(it)
                 tv.DataKeyValues.Add(it.KeyValues)

@@ -58,11 +58,11 @@ Namespace Telerik.Web.UI
             "function S(el){return{get_id:function(){return el.id},get_element:function(){return el}}}" &
             "function F(n,s,a){var f=n&&window[n];if(typeof f=='function')f(s,a);return !a.get_cancel()}" &
             "R.cb=function(el){var s=S(el);s.get_value=function(){return el.value};s.get_text=function(){var o=el.options[el.selectedIndex];return o?o.text:''};return s};" &
-            "R.tb=function(el){var s=S(el);s.focus=function(){el.focus()};s.get_value=function(){return el.value};s.set_value=function(v){el.value=v};return s};" &
+            "R.tb=function(el){var s=S(el);s.focus=function(){el.focus()};return s};" &
             "R.am=function(el){var s=S(el);s.ajaxRequest=function(a){__doPostBack(el.getAttribute('data-uid'),a)};return s};" &
             "R.menu=S;" &
             "window.$find=function(id){var el=document.getElementById(id),k=el&&el.getAttribute('data-rad');return k?R[k](el):null};" &
-            "R.cbChange=function(el){var o=el.options[el.selectedIndex],a=A({get_value:function(){return o.value},get_text:function(){return o.text},get_index:function(){return o.index}});" &
+            "R.cbChange=function(el){var o=el.options[el.selectedIndex],a=A({get_value:function(){return o.value},get_text:function(){return o.text}});" &
             "if(!F(el.getAttribute('data-changing'),R.cb(el),a)){el.selectedIndex=+el.getAttribute('data-last');return}" &
             "el.setAttribute('data-last',el.selectedIndex);if(el.getAttribute('data-apb'))__doPostBack(el.name,'')};" &
             "R.tbChange=function(el){var a=A(null),o=el.getAttribute('data-old');a.get_oldValue=function(){return o};a.get_newValue=function(){return el.value};" &
