@@ -164,12 +164,11 @@ Partial Public Class passwords_Shared_viewpasswords
         If row Is Nothing Then Return
         Dim item As Control = e.Item
         Dim checkedOutBy As String = row("CheckOutUserID").ToString()
-        Dim locked As Boolean = checkedOutBy <> "" AndAlso checkedOutBy <> UserID OrElse CBool(row("RequiresCheckOut")) AndAlso checkedOutBy = ""
         item.FindControl("PasswordCheckedOut").Visible = checkedOutBy <> ""
         CType(item.FindControl("CheckedOutToolTip"), Telerik.Web.UI.RadToolTip).Text = Server.HtmlEncode("Checked out by " & row("CheckOutUserName").ToString() & If(IsDBNull(row("CheckInAt")), "", " until " & row("CheckInAt").ToString()))
         item.FindControl("PasswordRequiresCheckOut").Visible = CBool(row("RequiresCheckOut")) AndAlso checkedOutBy = ""
         For Each name In {"ProvideAccessReasonFalseDiv", "ProvideAccessReasonTrueDiv", "PasswordHidden"}
-            If locked Then item.FindControl(name).Visible = False
+            If IsLocked(row) Then item.FindControl(name).Visible = False
         Next
         item.FindControl("NoPendingReset").Visible = IsDBNull(row("QueuedAt"))
         item.FindControl("PendingReset").Visible = Not IsDBNull(row("QueuedAt"))
@@ -182,6 +181,12 @@ Partial Public Class passwords_Shared_viewpasswords
             If menuItem.Text.ToLower().Contains("link") Then menuItem.Visible = Not IsDBNull(row("LinkID"))
         Next
     End Sub
+
+    ' A password checked out by another user, or one that must be checked out first, is not shown.
+    Protected Function IsLocked(ByVal row As Object) As Boolean
+        Dim checkedOutBy As String = row("CheckOutUserID").ToString()
+        Return checkedOutBy <> "" AndAlso checkedOutBy <> UserID OrElse CBool(row("RequiresCheckOut")) AndAlso checkedOutBy = ""
+    End Function
 
     ' Recent Activity: the list's audit records of the past 30 days, at most 500, newest first.
     Private Sub RadGrid2_NeedDataSource(ByVal sender As Object, ByVal e As Telerik.Web.UI.GridNeedDataSourceEventArgs) Handles RadGrid2.NeedDataSource
