@@ -31,6 +31,15 @@ Public Class Browser
         Return Send(New Uri(Address, action), body)
     End Function
 
+    ' Form values for PostBack, given as name, value, name, value …
+    Public Shared Function Fields(ByVal ParamArray pairs As String()) As Dictionary(Of String, String)
+        Dim d As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 1 Step 2
+            d(pairs(i)) = pairs(i + 1)
+        Next
+        Return d
+    End Function
+
     ' The values a browser would send: hidden and text inputs, checked boxes, the selected option of each select.
     Public Function FormFields() As Dictionary(Of String, String)
         Dim form As New Dictionary(Of String, String)

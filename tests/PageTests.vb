@@ -3,10 +3,6 @@
 <Collection("page")>
 Public Class PageTests
 
-    Private Shared Function Field(ByVal name As String, ByVal value As String) As Dictionary(Of String, String)
-        Return New Dictionary(Of String, String) From {{name, value}}
-    End Function
-
     <Fact>
     Public Sub OpeningAListServesThePageWithItsGridsAndExportButtons()
         Dim b As New Browser("ann")
@@ -71,14 +67,14 @@ Public Class PageTests
     Public Sub SearchNarrowsThePasswordsAndEraseShowsAllAgain()
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=1")
-        b.PostBack("RadComboBox1", "", Field("RadComboBox1", "relay"))
+        b.PostBack("RadComboBox1", "", Browser.Fields("RadComboBox1", "relay"))
         Assert.Contains(">Mail Server<", b.Html)
         Assert.DoesNotContain(">Zeta Router<", b.Html)
         Assert.Matches("id=""ClearFilterButton2""[^>]*display:inline", b.Html)
-        b.PostBack("", "", New Dictionary(Of String, String) From {{"EraseButton.x", "3"}, {"EraseButton.y", "3"}})
+        b.PostBack("", "", Browser.Fields("EraseButton.x", "3", "EraseButton.y", "3"))
         Assert.Contains(">Zeta Router<", b.Html)
         Assert.Matches("id=""ClearFilterButton2""[^>]*display:none", b.Html)
-        b.PostBack("", "", New Dictionary(Of String, String) From {{"RadComboBox1", "zeta"}, {"SearchButton.x", "3"}, {"SearchButton.y", "3"}})
+        b.PostBack("", "", Browser.Fields("RadComboBox1", "zeta", "SearchButton.x", "3", "SearchButton.y", "3"))
         Assert.DoesNotContain(">Mail Server<", b.Html)
         b.PostBack("ClearFilterButton2")
         Assert.Contains(">Mail Server<", b.Html)
@@ -89,16 +85,16 @@ Public Class PageTests
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=3")
         Assert.Contains("Page 1 of 2", b.Html)
-        b.PostBack("GridActionsComboBox2", "", Field("GridActionsComboBox2", "0"))
+        b.PostBack("GridActionsComboBox2", "", Browser.Fields("GridActionsComboBox2", "0"))
         Assert.Contains("Many 12", b.Html)
         Assert.DoesNotContain("Page 1 of 2", b.Html)
         Assert.Matches("<option[^>]*selected[^>]*>Grid Layout Actions", b.Html)
-        b.PostBack("GridActionsComboBox", "", Field("GridActionsComboBox", "Save"))
+        b.PostBack("GridActionsComboBox", "", Browser.Fields("GridActionsComboBox", "Save"))
         Assert.Equal("0", Host.Sql("SELECT RadGrid1PageSize FROM Users WHERE UserID = 'ann'"))
         b.Open("?PasswordListID=3")
         Assert.Contains("Many 12", b.Html)
-        b.PostBack("GridActionsComboBox2", "", Field("GridActionsComboBox2", "10"))
-        b.PostBack("GridActionsComboBox2", "", Field("GridActionsComboBox2", "Save"))
+        b.PostBack("GridActionsComboBox2", "", Browser.Fields("GridActionsComboBox2", "10"))
+        b.PostBack("GridActionsComboBox2", "", Browser.Fields("GridActionsComboBox2", "Save"))
         Assert.Equal("10", Host.Sql("SELECT RadGrid1PageSize FROM Users WHERE UserID = 'ann'"))
     End Sub
 
@@ -106,9 +102,9 @@ Public Class PageTests
     Public Sub FavoriteCheckBoxAddsAndRemovesTheListFromTheFavorites()
         Dim b As New Browser("val")
         b.Open("?PasswordListID=1")
-        b.PostBack("FavoritePasswordList", "", Field("FavoritePasswordList", "on"))
+        b.PostBack("FavoritePasswordList", "", Browser.Fields("FavoritePasswordList", "on"))
         Assert.Equal("1", Host.Sql("SELECT COUNT(*) FROM FavoritePasswordLists WHERE UserID = 'val' AND PasswordListID = 1"))
-        b.PostBack("FavoritePasswordList", "", Field("FavoritePasswordList", Nothing))
+        b.PostBack("FavoritePasswordList", "", Browser.Fields("FavoritePasswordList", Nothing))
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM FavoritePasswordLists WHERE UserID = 'val' AND PasswordListID = 1"))
     End Sub
 
@@ -126,10 +122,10 @@ Public Class PageTests
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=3")
         Assert.Matches("<option[^>]*disabled[^>]*>Bulk Delete Selected Passwords", b.Html)
-        b.PostBack("ListAdminActionsComboBox", "", Field("ListAdminActionsComboBox", "DeleteCheckboxes"))
+        b.PostBack("ListAdminActionsComboBox", "", Browser.Fields("ListAdminActionsComboBox", "DeleteCheckboxes"))
         Assert.Matches("<option value=""BulkDelete"">Bulk Delete Selected Passwords", b.Html)
         Dim index As String = Regex.Match(b.Html, "name=""RadGrid1\$sel"" value=""(\d+)""(?:(?!RadGrid1\$sel).)*?Many 02", RegexOptions.Singleline).Groups(1).Value
-        b.PostBack("ListAdminActionsComboBox2", "", New Dictionary(Of String, String) From {{"ListAdminActionsComboBox2", "BulkDelete"}, {"RadGrid1$sel", index}})
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "BulkDelete", "RadGrid1$sel", index))
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Passwords WHERE Title = 'Many 02'"))
         Assert.Equal("11", Host.Sql("SELECT COUNT(*) FROM Passwords WHERE PasswordListID = 3"))
         Assert.Contains("Bulk Delete", b.Html)
@@ -139,8 +135,8 @@ Public Class PageTests
     Public Sub BulkDeleteWithNothingSelectedDeletesNothing()
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=1")
-        b.PostBack("ListAdminActionsComboBox", "", Field("ListAdminActionsComboBox", "DeleteCheckboxes"))
-        b.PostBack("ListAdminActionsComboBox", "", Field("ListAdminActionsComboBox", "BulkDelete"))
+        b.PostBack("ListAdminActionsComboBox", "", Browser.Fields("ListAdminActionsComboBox", "DeleteCheckboxes"))
+        b.PostBack("ListAdminActionsComboBox", "", Browser.Fields("ListAdminActionsComboBox", "BulkDelete"))
         Assert.Contains("displayPopupMessage('No passwords were selected.')", b.Html)
         Assert.Equal("3", Host.Sql("SELECT COUNT(*) FROM Passwords WHERE PasswordListID = 1"))
     End Sub
@@ -150,9 +146,9 @@ Public Class PageTests
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=1")
         Assert.DoesNotContain("testkey1", b.Html)
-        b.PostBack("ListAdminActionsComboBox2", "", Field("ListAdminActionsComboBox2", "WebAPI"))
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "WebAPI"))
         Assert.Contains("testkey1", b.Html)
-        b.PostBack("ListAdminActionsComboBox2", "", Field("ListAdminActionsComboBox2", "WebAPI"))
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "WebAPI"))
         Assert.DoesNotContain("testkey1", b.Html)
     End Sub
 
@@ -160,7 +156,7 @@ Public Class PageTests
     Public Sub AdministratorActionsAreRefusedToAViewer()
         Dim b As New Browser("val")
         b.Open("?PasswordListID=1")
-        b.PostBack("ListAdminActionsComboBox2", "", Field("ListAdminActionsComboBox2", "WebAPI"))
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "WebAPI"))
         Assert.DoesNotContain("testkey1", b.Html)
         b.PostBack("AddButton2")
         Assert.DoesNotContain("addpassword.aspx", b.Html)
@@ -171,11 +167,11 @@ Public Class PageTests
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=2")
         Assert.Matches("id=""SharedPrivateLabel""[^>]*>Private<", b.Html)
-        b.PostBack("ListAdminActionsComboBox2", "", Field("ListAdminActionsComboBox2", "ConvertShared"))
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "ConvertShared"))
         Assert.Matches("id=""SharedPrivateLabel""[^>]*>Shared<", b.Html)
         Assert.Equal("0", Host.Sql("SELECT PrivatePasswordList FROM PasswordLists WHERE PasswordListID = 2"))
         b.Open("?PasswordListID=4")
-        b.PostBack("ListAdminActionsComboBox2", "", Field("ListAdminActionsComboBox2", "Delete"))
+        b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "Delete"))
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM PasswordLists WHERE PasswordListID = 4"))
         Assert.Equal("1", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordListID = 4 AND Activity = 'Password List Deleted'"))
     End Sub
@@ -184,7 +180,7 @@ Public Class PageTests
     Public Sub ScreenActionsOpenTheirScreenWithTheListsId()
         Dim b As New Browser("ann")
         b.Open("?PasswordListID=1")
-        b.PostBack("ListAdminActionsComboBox", "", Field("ListAdminActionsComboBox", "Edit"))
+        b.PostBack("ListAdminActionsComboBox", "", Browser.Fields("ListAdminActionsComboBox", "Edit"))
         Assert.Contains("OpenAddEditPasswordWindow('/passwordlists/editpasswordlist.aspx?PasswordListID=1'", b.Html)
     End Sub
 

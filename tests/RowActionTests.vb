@@ -3,14 +3,6 @@
 <Collection("page")>
 Public Class RowActionTests
 
-    Private Shared Function Fields(ByVal ParamArray pairs As String()) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2
-            d(pairs(i)) = pairs(i + 1)
-        Next
-        Return d
-    End Function
-
     ' The UniqueID prefix (e.g. "RadGrid1$i4") of the grid row that shows this text.
     Private Shared Function RowOf(ByVal b As Browser, ByVal grid As String, ByVal text As String) As String
         For Each row In Regex.Split(b.Html, "<tr class=""rg")
@@ -23,7 +15,7 @@ Public Class RowActionTests
     ' A click on a row's button: image buttons post their coordinates, link buttons their UniqueID.
     Private Shared Sub Click(ByVal b As Browser, ByVal grid As String, ByVal text As String, ByVal button As String)
         Dim id As String = RowOf(b, grid, text) & "$" & button
-        If b.Html.Contains("type=""image"" name=""" & id & """") Then b.PostBack("", "", Fields(id & ".x", "3", id & ".y", "3")) Else b.PostBack(id)
+        If b.Html.Contains("type=""image"" name=""" & id & """") Then b.PostBack("", "", Browser.Fields(id & ".x", "3", id & ".y", "3")) Else b.PostBack(id)
     End Sub
 
     ' A click on an item of the row's Actions menu: the menu posts back the item's index path.
@@ -155,10 +147,10 @@ Public Class RowActionTests
     Public Sub RevealPutsTheFieldsValueInTheValueAndRecordsTheView()
         Dim b As New Browser("max")
         b.Open("?PasswordListID=70")
-        b.PostBack("GetValueButton", "", Fields("ObjectID", "RadGrid1_i0_MaskedGenericField1Button", "ObjectValue", "GenericField1", "PasswordID", "701"))
+        b.PostBack("GetValueButton", "", Browser.Fields("ObjectID", "RadGrid1_i0_MaskedGenericField1Button", "ObjectValue", "GenericField1", "PasswordID", "701"))
         Assert.Equal("alpha-pin-701", b.FormFields()("TheValue"))
         Assert.Contains("The PIN of &#39;Alpha Host&#39; was shown.", b.Html)
-        b.PostBack("GetValueButton", "", Fields("ObjectID", "RadGrid1_i0_MaskedPasswordButton", "ObjectValue", "Password", "PasswordID", "701", "TheValue", ""))
+        b.PostBack("GetValueButton", "", Browser.Fields("ObjectID", "RadGrid1_i0_MaskedPasswordButton", "ObjectValue", "Password", "PasswordID", "701", "TheValue", ""))
         Assert.Equal("Alpha-Pass-701", b.FormFields()("TheValue"))
     End Sub
 
@@ -166,7 +158,7 @@ Public Class RowActionTests
     Public Sub CopyRecordsWhichFieldOfWhichPasswordWasCopied()
         Dim b As New Browser("val")
         b.Open("?PasswordListID=70")
-        b.PostBack("AddAuditLink", "", Fields("hiddenPasswordField", "GenericField1Password¿Fish¿Chips¿¿705¿fish"))
+        b.PostBack("AddAuditLink", "", Browser.Fields("hiddenPasswordField", "GenericField1Password¿Fish¿Chips¿¿705¿fish"))
         Assert.Contains("The PIN of &#39;Fish&#191;Chips&#39; was copied to the clipboard.", b.Html)
         Assert.Equal("1", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = 705 AND UserID = 'val' AND Activity = 'Password Copied to Clipboard'"))
     End Sub
@@ -215,7 +207,7 @@ Public Class RowActionTests
     Public Sub RevealIsRefusedWhereTheUserMayNotSeeTheValue(ByVal user As String, ByVal field As String, ByVal id As String)
         Dim b As New Browser(user)
         b.Open("?PasswordListID=70")
-        b.PostBack("GetValueButton", "", Fields("ObjectID", "x", "ObjectValue", field, "PasswordID", id))
+        b.PostBack("GetValueButton", "", Browser.Fields("ObjectID", "x", "ObjectValue", field, "PasswordID", id))
         Assert.Equal("", b.FormFields()("TheValue"))
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordListID = 70 AND UserID = '" & user & "' AND PasswordID = " & id & " AND Activity = 'Password Viewed'"))
     End Sub
@@ -224,7 +216,7 @@ Public Class RowActionTests
     Public Sub CopyOfAPasswordTheUserMayNotSeeIsNotRecorded()
         Dim b As New Browser("val")
         b.Open("?PasswordListID=70")
-        b.PostBack("AddAuditLink", "", Fields("hiddenPasswordField", "Password¿Secret Host¿¿706¿secret"))
+        b.PostBack("AddAuditLink", "", Browser.Fields("hiddenPasswordField", "Password¿Secret Host¿¿706¿secret"))
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = 706"))
     End Sub
 
