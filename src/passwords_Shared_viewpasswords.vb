@@ -70,7 +70,7 @@ Partial Public Class passwords_Shared_viewpasswords
         End If
         PermissionsLabel.Text = PermissionNames(Permission)
         FavoritePasswordList.Checked = Not IsDBNull(PasswordListRow("FavoritePasswordListID"))
-        PasswordStrengthButton.OnClientClick = PasswordStrengthButton.OnClientClick.Replace("PasswordStrengthPolicyID=", "PasswordStrengthPolicyID=" & PasswordListRow("PasswordStrengthPolicyID").ToString())
+        PasswordStrengthButton.OnClientClick = System.Text.RegularExpressions.Regex.Replace(PasswordStrengthButton.OnClientClick, "PasswordStrengthPolicyID=\d*", "PasswordStrengthPolicyID=" & PasswordListRow("PasswordStrengthPolicyID").ToString())
         PasswordListIDLabel.Text = PasswordListID.ToString()
         APIKey.Text = Server.HtmlEncode(PasswordListRow("APIKey").ToString())
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class passwords_Shared_viewpasswords
         CType(item.FindControl("RadToolTip1"), Telerik.Web.UI.RadToolTip).Text = Server.HtmlEncode(row("Notes").ToString()).Replace(vbLf, "<br />")
         Dim menu As Telerik.Web.UI.RadMenu = CType(item.FindControl("RadMenu1"), Telerik.Web.UI.RadMenu)
         For Each menuItem As Telerik.Web.UI.RadMenuItem In menu.Items(0).Items
-            If menuItem.Text.ToLower().Contains("link") Then menuItem.Visible = Not IsDBNull(row("LinkID"))
+            If menuItem.Text.Contains("Linked") OrElse menuItem.Text.StartsWith("Unlink") Then menuItem.Visible = Not IsDBNull(row("LinkID"))
         Next
     End Sub
 

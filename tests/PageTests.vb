@@ -169,6 +169,7 @@ Public Class PageTests
         Assert.Matches("id=""SharedPrivateLabel""[^>]*>Private<", b.Html)
         b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "ConvertShared"))
         Assert.Matches("id=""SharedPrivateLabel""[^>]*>Shared<", b.Html)
+        Assert.Contains("PasswordStrengthPolicyID=1&#39;", b.Html)
         Assert.Equal("0", Host.Sql("SELECT PrivatePasswordList FROM PasswordLists WHERE PasswordListID = 2"))
         b.Open("?PasswordListID=4")
         b.PostBack("ListAdminActionsComboBox2", "", Browser.Fields("ListAdminActionsComboBox2", "Delete"))

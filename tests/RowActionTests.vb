@@ -18,9 +18,10 @@ Public Class RowActionTests
         If b.Html.Contains("type=""image"" name=""" & id & """") Then b.PostBack("", "", Browser.Fields(id & ".x", "3", id & ".y", "3")) Else b.PostBack(id)
     End Sub
 
-    ' A click on an item of the row's Actions menu: the menu posts back the item's index path.
+    ' A click on an item of the row's Actions menu, as that row shows it: the menu posts back the item's index path.
     Private Shared Sub ClickMenu(ByVal b As Browser, ByVal title As String, ByVal item As String)
-        Dim path As String = Regex.Match(b.Html, "data-path=""(0:\d+)""[^>]*>(?:<img[^>]*>)?<span class=""rmText"">" & Regex.Escape(System.Web.HttpUtility.HtmlEncode(item)) & "<").Groups(1).Value
+        Dim row As String = Regex.Split(b.Html, "<tr class=""rg").First(Function(r) r.Contains(title))
+        Dim path As String = Regex.Match(row, "data-path=""(0:\d+)""[^>]*>(?:<img[^>]*>)?<span class=""rmText"">" & Regex.Escape(System.Web.HttpUtility.HtmlEncode(item)) & "<").Groups(1).Value
         b.PostBack(RowOf(b, "RadGrid1", title) & "$RadMenu1", path)
     End Sub
 
@@ -57,6 +58,8 @@ Public Class RowActionTests
         b.Open("?PasswordListID=70")
         ClickMenu(b, "Fish&#191;Chips", item)
         Assert.Equal(screen, OpenedScreen(b))
+        ClickMenu(b, "Alpha Host", "Copy or Email Password Permalink")
+        Assert.Equal("/passwords/shared/passwordpermalink.aspx?PasswordID=701&PasswordListID=70", OpenedScreen(b))
     End Sub
 
     <Fact>
