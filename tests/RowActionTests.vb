@@ -3,13 +3,17 @@
 <Collection("page")>
 Public Class RowActionTests
 
-    ' The UniqueID prefix (e.g. "RadGrid1$i4") of the grid row that shows this text.
-    Private Shared Function RowOf(ByVal b As Browser, ByVal grid As String, ByVal text As String) As String
+    ' The html of the grid row that shows this text.
+    Private Shared Function RowHtml(ByVal b As Browser, ByVal grid As String, ByVal text As String) As String
         For Each row In Regex.Split(b.Html, "<tr class=""rg")
-            Dim m As Match = Regex.Match(row, "id=""(" & grid & "_i\d+)_")
-            If m.Success AndAlso row.Contains(text) Then Return m.Groups(1).Value.Replace("_", "$")
+            If Regex.IsMatch(row, "id=""" & grid & "_i\d+_") AndAlso row.Contains(text) Then Return row
         Next
         Throw New Exception(text & " is not in " & grid)
+    End Function
+
+    ' The UniqueID prefix (e.g. "RadGrid1$i4") of the grid row that shows this text.
+    Private Shared Function RowOf(ByVal b As Browser, ByVal grid As String, ByVal text As String) As String
+        Return Regex.Match(RowHtml(b, grid, text), "id=""(" & grid & "_i\d+)_").Groups(1).Value.Replace("_", "$")
     End Function
 
     ' A click on a row's button: image buttons post their coordinates, link buttons their UniqueID.
@@ -20,8 +24,7 @@ Public Class RowActionTests
 
     ' A click on an item of the row's Actions menu, as that row shows it: the menu posts back the item's index path.
     Private Shared Sub ClickMenu(ByVal b As Browser, ByVal title As String, ByVal item As String)
-        Dim row As String = Regex.Split(b.Html, "<tr class=""rg").First(Function(r) r.Contains(title))
-        Dim path As String = Regex.Match(row, "data-path=""(0:\d+)""[^>]*>(?:<img[^>]*>)?<span class=""rmText"">" & Regex.Escape(System.Web.HttpUtility.HtmlEncode(item)) & "<").Groups(1).Value
+        Dim path As String = Regex.Match(RowHtml(b, "RadGrid1", title), "data-path=""(0:\d+)""[^>]*>(?:<img[^>]*>)?<span class=""rmText"">" & Regex.Escape(System.Web.HttpUtility.HtmlEncode(item)) & "<").Groups(1).Value
         b.PostBack(RowOf(b, "RadGrid1", title) & "$RadMenu1", path)
     End Sub
 
