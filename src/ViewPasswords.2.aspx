@@ -16,7 +16,7 @@
                                     <asp:LinkButton ID="GenericField6PasswordButton" runat="server" Style="text-decoration: none; color: #777777; padding-left: 6px;" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" ToolTip="Click to Show or Hide Password" CssClass="wordwrap"></asp:LinkButton>
 
                                     <div id="d_clip_container" style="display: <%# Iif(HttpUtility.htmlEncode(Eval("GenericField6").ToString) = "", "none", "block") %>;">
-                                        <div class="multiple" id='<%# Passwordstate.Crypto.XOREncryption("9119", Eval("GenericField6").ToString) %>' clipValue="" commandargument="<%# "GenericField6Password" & "¿" & HttpUtility.htmlEncode(Eval("Title").ToString) & "¿" & HttpUtility.htmlEncode(Eval("Description").ToString) & "¿" & Eval("PasswordID") & "¿" & HttpUtility.htmlEncode(Eval("UserName").ToString) %>" title="Copy password to clipboard"></div>
+                                        <div class="multiple" id='<%# HttpUtility.HtmlEncode(Eval("PasswordID")) %>' clipValue="" commandargument="<%# "GenericField6Password" & "¿" & HttpUtility.htmlEncode(Eval("Title").ToString) & "¿" & HttpUtility.htmlEncode(Eval("Description").ToString) & "¿" & Eval("PasswordID") & "¿" & HttpUtility.htmlEncode(Eval("UserName").ToString) %>" title="Copy password to clipboard"></div>
                                     </div>
                                 </ItemTemplate>
                             </telerik:GridTemplateColumn>
@@ -51,7 +51,7 @@
                                     <asp:LinkButton ID="MaskedGenericField7Button" runat="server" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" ToolTip="Click to Show or Hide Password" CssClass="wordwrap" Visible='<%# Iif(HttpUtility.htmlEncode(Eval("GenericField7").ToString) = "", "false", "true") %>' hiddenValues='<%# Eval("PasswordID") & "¿" & HttpUtility.htmlEncode(Eval("Title").ToString) & "¿" & "" & "¿" & MaskPassword(Eval("GenericField7").ToString) & "¿" & GetPasswordStrengthText2(Eval("GenericField7").ToString) & "¿" & HttpUtility.htmlEncode(Eval("UserName").ToString) & "¿" & HttpUtility.htmlEncode(Eval("Description").ToString) %>'><%# MaskPassword(Eval("GenericField7").ToString) %></asp:LinkButton>
 
                                     <div id="d_clip_container" style="display: <%# Iif(HttpUtility.htmlEncode(Eval("GenericField7").ToString) = "", "none", "block") %>;">
-                                        <div class="multiple" id='<%# Passwordstate.Crypto.XOREncryption("9119", Eval("GenericField7").ToString) %>' clipValue="" commandargument="<%# "GenericField7Password" & "¿" & HttpUtility.htmlEncode(Eval("Title").ToString) & "¿" & HttpUtility.htmlEncode(Eval("Description").ToString) & "¿" & Eval("PasswordID") & "¿" & HttpUtility.htmlEncode(Eval("UserName").ToString) %>" title="Copy password to clipboard"></div>
+                                        <div class="multiple" id='<%# HttpUtility.HtmlEncode(Eval("PasswordID")) %>' clipValue="" commandargument="<%# "GenericField7Password" & "¿" & HttpUtility.htmlEncode(Eval("Title").ToString) & "¿" & HttpUtility.htmlEncode(Eval("Description").ToString) & "¿" & Eval("PasswordID") & "¿" & HttpUtility.htmlEncode(Eval("UserName").ToString) %>" title="Copy password to clipboard"></div>
                                     </div>
                                 </ItemTemplate>
 

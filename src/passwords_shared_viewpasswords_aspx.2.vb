@@ -100,7 +100,7 @@ Namespace ASP
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(literal.BindingContainer, GridItem)
             literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
-            literal.SetDataBoundString(1, Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField1").ToString()), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(1, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("PasswordID")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(2, Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField1Password", HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), CultureInfo.CurrentCulture))
         End Sub
 

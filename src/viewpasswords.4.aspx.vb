@@ -53,7 +53,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim clipContainer As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim gridRow As GridItem = CType(clipContainer.BindingContainer, GridItem)
         clipContainer.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
-        clipContainer.SetDataBoundString(1, Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField3").ToString()), CultureInfo.CurrentCulture))
+        clipContainer.SetDataBoundString(1, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("PasswordID")), CultureInfo.CurrentCulture))
         clipContainer.SetDataBoundString(2, Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField3Password", HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), CultureInfo.CurrentCulture))
     End Sub
 

@@ -41,7 +41,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     container = CType(literal.BindingContainer, GridItem)
 
     literal.SetDataBoundString(0, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField4").ToString) = "", "none", "block"), CultureInfo.CurrentCulture))
-    literal.SetDataBoundString(1, Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Eval("GenericField4").ToString), CultureInfo.CurrentCulture))
+    literal.SetDataBoundString(1, Convert.ToString(HttpUtility.HtmlEncode(Eval("PasswordID")), CultureInfo.CurrentCulture))
     literal.SetDataBoundString(2, Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField4Password", HttpUtility.HtmlEncode(Eval("Title").ToString), HttpUtility.HtmlEncode(Eval("Description").ToString), Eval("PasswordID"), HttpUtility.HtmlEncode(Eval("UserName").ToString)), CultureInfo.CurrentCulture))
 
   End Sub

@@ -127,7 +127,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
         __ctrl.SetDataBoundString(0, Global.System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(container.DataItem, "GenericField2").ToString()) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(1, Global.System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField2").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(1, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), Global.System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(2, Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField2Password", Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

@@ -42,7 +42,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         
         container.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119",Me.Eval("GenericField5").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        container.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
         
         container.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField5Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         
@@ -699,7 +699,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         
         container.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119",Me.Eval("GenericField6").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        container.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
         
         container.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField6Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         

@@ -118,7 +118,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
-        target.SetDataBoundString(1, Global.System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField7").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), Global.System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField7Password", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString), Me.Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
     
@@ -450,7 +450,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField8").ToString) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
-        target.SetDataBoundString(1, Global.System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("GenericField8").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), Global.System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField8Password", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString), Me.Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
     

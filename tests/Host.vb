@@ -4,7 +4,7 @@ Public Class Host
     Implements IDisposable
 
     Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("TEST_PORT"), "8650"))
-    Public Shared ReadOnly Root As String = System.IO.Path.GetFullPath(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public Shared ReadOnly Root As String = System.IO.Path.GetFullPath(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(Host).Assembly.Location), "..", ".."))
     Public Shared ReadOnly Database As String = System.IO.Path.Combine(Root, ".run", "test" & Port & ".db")
     Private ReadOnly pids As String
 

@@ -164,7 +164,10 @@ Public Class RowActionTests
     Public Sub CopyRecordsWhichFieldOfWhichPasswordWasCopied()
         Dim b As New Browser("val")
         b.Open("?PasswordListID=70")
+        Assert.DoesNotContain("fish-pin-705", b.Html)
+        Assert.Contains("<div class=""multiple"" id='705'", b.Html)
         b.PostBack("AddAuditLink", "", Browser.Fields("hiddenPasswordField", "GenericField1Password¿Fish¿Chips¿¿705¿fish"))
+        Assert.Equal("fish-pin-705", b.FormFields()("TheValue"))
         Assert.Contains("The PIN of &#39;Fish&#191;Chips&#39; was copied to the clipboard.", b.Html)
         Assert.Equal("1", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = 705 AND UserID = 'val' AND Activity = 'Password Copied to Clipboard'"))
     End Sub
@@ -218,12 +221,16 @@ Public Class RowActionTests
         Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordListID = 70 AND UserID = '" & user & "' AND PasswordID = " & id & " AND Activity = 'Password Viewed'"))
     End Sub
 
-    <Fact>
-    Public Sub CopyOfAPasswordTheUserMayNotSeeIsNotRecorded()
-        Dim b As New Browser("val")
+    <Theory>
+    <InlineData("val", "706")>
+    <InlineData("hid", "701")>
+    <InlineData("ann", "704")>
+    Public Sub CopyOfAPasswordTheUserMayNotSeeGivesNothingAndIsNotRecorded(ByVal user As String, ByVal id As String)
+        Dim b As New Browser(user)
         b.Open("?PasswordListID=70")
-        b.PostBack("AddAuditLink", "", Browser.Fields("hiddenPasswordField", "Password¿Secret Host¿¿706¿secret"))
-        Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = 706"))
+        b.PostBack("AddAuditLink", "", Browser.Fields("hiddenPasswordField", "Password¿Host¿¿" & id & "¿x"))
+        Assert.Equal("", b.FormFields()("TheValue"))
+        Assert.Equal("0", Host.Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = " & id & " AND UserID = '" & user & "' AND Activity = 'Password Copied to Clipboard'"))
     End Sub
 
 End Class
