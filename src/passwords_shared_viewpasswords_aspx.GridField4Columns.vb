@@ -22,7 +22,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control339() As DataBoundLiteralControl
-    Dim result As DataBoundLiteralControl
     Dim literal As New DataBoundLiteralControl(4, 3)
     literal.TemplateControl = Me
     literal.SetStaticString(0, vbCrLf & "                                            <div id=""d_clip_container"" style=""display: ")
@@ -31,8 +30,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     literal.SetStaticString(3, """ title=""Copy password to clipboard""></div>" & vbCrLf & "                                            </div>" & vbCrLf & "                                        ")
     AddHandler literal.DataBinding, AddressOf __DataBind__control339
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 91526, 650, False})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   Public Sub __DataBind__control339(ByVal sender As Object, ByVal e As EventArgs)
@@ -61,7 +59,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control334() As GridTemplateColumn
-    Dim result As GridTemplateColumn
     Dim column As New GridTemplateColumn
     column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control335), Nothing)
     column.DataField = "GenericField4"
@@ -71,8 +68,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     column.DataType = GetType(System.String)
     column.AutoPostBackOnFilter = True
     column.CurrentFilterFunction = GridKnownFunction.Contains
-    result = column
-    Return result
+    Return column
   End Function
 
 #End Region
@@ -81,7 +77,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control342() As DataBoundLiteralControl
-    Dim result As DataBoundLiteralControl
     Dim literal As New DataBoundLiteralControl(3, 2)
     literal.TemplateControl = Me
     literal.SetStaticString(0, vbCrLf & "                                         <a href=""javascript: MM_openBrWindow('")
@@ -89,8 +84,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     literal.SetStaticString(2, ";"">" & vbCrLf & "                                                ")
     AddHandler literal.DataBinding, AddressOf __DataBind__control342
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 92785, 289, False})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   Public Sub __DataBind__control342(ByVal sender As Object, ByVal e As EventArgs)
@@ -105,7 +99,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control343() As System.Web.UI.WebControls.Image
-    Dim result As System.Web.UI.WebControls.Image
     Dim image As New System.Web.UI.WebControls.Image
     image.TemplateControl = Me
     image.ApplyStyleSheetSkin(Me)
@@ -115,8 +108,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     CType(image, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
     AddHandler image.DataBinding, AddressOf __DataBinding__control343
     Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 93127, 257, False})
-    result = image
-    Return result
+    Return image
   End Function
 
   Public Sub __DataBinding__control343(ByVal sender As Object, ByVal e As EventArgs)
@@ -130,17 +122,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control344() As LiteralControl
-    Dim result As LiteralControl
     Dim literal As New LiteralControl(vbCrLf & "                                         </a>" & vbCrLf & "                                        ")
     literal.TemplateControl = Me
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 93384, 89, True})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control345() As System.Web.UI.WebControls.Image
-    Dim result As System.Web.UI.WebControls.Image
     Dim image As New System.Web.UI.WebControls.Image
     image.TemplateControl = Me
     image.ApplyStyleSheetSkin(Me)
@@ -150,8 +139,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     CType(image, IAttributeAccessor).SetAttribute("title", "")
     AddHandler image.DataBinding, AddressOf __DataBinding__control345
     Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 93473, 248, False})
-    result = image
-    Return result
+    Return image
   End Function
 
   Public Sub __DataBinding__control345(ByVal sender As Object, ByVal e As EventArgs)
@@ -165,12 +153,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control346() As LiteralControl
-    Dim result As LiteralControl
     Dim literal As New LiteralControl(vbCrLf & "                                        ")
     literal.TemplateControl = Me
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 93721, 42, True})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   <DebuggerNonUserCode()>
@@ -194,7 +180,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control340() As GridTemplateColumn
-    Dim result As GridTemplateColumn
     Dim column As New GridTemplateColumn
     column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control341), Nothing)
     column.DataField = "GenericField4"
@@ -206,8 +191,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     column.CurrentFilterFunction = GridKnownFunction.Contains
     column.HeaderStyle.HorizontalAlign = HorizontalAlign.Center
     column.ItemStyle.HorizontalAlign = HorizontalAlign.Center
-    result = column
-    Return result
+    Return column
   End Function
 
 #End Region
@@ -216,7 +200,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control349() As DataBoundLiteralControl
-    Dim result As DataBoundLiteralControl
     Dim literal As New DataBoundLiteralControl(3, 2)
     literal.TemplateControl = Me
     literal.SetStaticString(0, vbCrLf & "                                            <a href=""javascript: MM_openBrWindow('")
@@ -224,8 +207,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     literal.SetStaticString(2, "</a>" & vbCrLf & "                                        ")
     AddHandler literal.DataBinding, AddressOf __DataBind__control349
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 94163, 471, False})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   Public Sub __DataBind__control349(ByVal sender As Object, ByVal e As EventArgs)
@@ -247,7 +229,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control347() As GridTemplateColumn
-    Dim result As GridTemplateColumn
     Dim column As New GridTemplateColumn
     column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control348), Nothing)
     column.DataField = "GenericField4"
@@ -257,8 +238,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     column.DataType = GetType(System.String)
     column.AutoPostBackOnFilter = True
     column.CurrentFilterFunction = GridKnownFunction.Contains
-    result = column
-    Return result
+    Return column
   End Function
 
 #End Region
@@ -271,7 +251,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control350() As GridDateTimeColumn
-    Dim result As GridDateTimeColumn
     Dim column As New GridDateTimeColumn
     column.DataField = "GenericField4"
     column.UniqueName = "GenericField4Date"
@@ -284,8 +263,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     column.FilterControlWidth = Unit.Pixel(110)
     column.AutoPostBackOnFilter = True
     column.CurrentFilterFunction = GridKnownFunction.Contains
-    result = column
-    Return result
+    Return column
   End Function
 
 #End Region
@@ -294,15 +272,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control353() As DataBoundLiteralControl
-    Dim result As DataBoundLiteralControl
     Dim literal As New DataBoundLiteralControl(2, 1)
     literal.TemplateControl = Me
     literal.SetStaticString(0, vbCrLf & "                                            ")
     literal.SetStaticString(1, vbCrLf & "                                        ")
     AddHandler literal.DataBinding, AddressOf __DataBind__control353
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 95555, 219, False})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   Public Sub __DataBind__control353(ByVal sender As Object, ByVal e As EventArgs)
@@ -323,7 +299,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control351() As GridTemplateColumn
-    Dim result As GridTemplateColumn
     Dim column As New GridTemplateColumn
     column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control352), Nothing)
     column.DataField = "GenericField5"
@@ -333,28 +308,23 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     column.DataType = GetType(System.String)
     column.AutoPostBackOnFilter = True
     column.CurrentFilterFunction = GridKnownFunction.Contains
-    result = column
-    Return result
+    Return column
   End Function
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control356() As LiteralControl
-    Dim result As LiteralControl
     Dim literal As New LiteralControl(vbCrLf & "                                            ")
     literal.TemplateControl = Me
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 96221, 46, True})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control358() As DataBoundLiteralControl
-    Dim result As DataBoundLiteralControl
     Dim literal As New DataBoundLiteralControl(1, 1)
     AddHandler literal.DataBinding, AddressOf __DataBind__control358
     Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 97062, 51, False})
-    result = literal
-    Return result
+    Return literal
   End Function
 
   Public Sub __DataBind__control358(ByVal sender As Object, ByVal e As EventArgs)
@@ -368,7 +338,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
   <DebuggerNonUserCode()>
   Private Function __BuildControl__control357() As LinkButton
-    Dim result As LinkButton
     Dim button As New LinkButton
     button.TemplateControl = Me
     button.ApplyStyleSheetSkin(Me)
@@ -382,8 +351,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     parser.AddParsedSubObject(maskedLiteral)
     AddHandler button.DataBinding, AddressOf __DataBinding__control357
     Me.__PageInspector_SetTraceData(New Object() {button, Nothing, 96267, 863, False})
-    result = button
-    Return result
+    Return button
   End Function
 
   Public Sub __DataBinding__control357(ByVal sender As Object, ByVal e As EventArgs)

@@ -10,7 +10,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control252() As Global.System.Web.UI.WebControls.ImageButton
-        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
         Dim __ctrl As Global.System.Web.UI.WebControls.ImageButton
 
 
@@ -26,8 +25,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBinding__control252)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 67623, 879, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -58,15 +56,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control253() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
 
         __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                      " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 68502, 130, True)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -165,7 +161,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control236() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
 
 
@@ -178,8 +173,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.DataType = GetType(String)
         __ctrl.AutoPostBackOnFilter = True
         __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -190,15 +184,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control256() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
 
         __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 69074, 46, True)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -209,7 +201,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control257() As Global.System.Web.UI.WebControls.Image
-        Dim ctrl As Global.System.Web.UI.WebControls.Image
         Dim __ctrl As Global.System.Web.UI.WebControls.Image
 
 
@@ -223,8 +214,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top;")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBinding__control257)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 69120, 497, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -253,7 +243,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control258() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
 
@@ -263,8 +252,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBind__control258)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 69617, 221, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -320,7 +308,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control254() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
 
 
@@ -334,8 +321,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
         __ctrl.AutoPostBackOnFilter = True
         __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -346,15 +332,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control261() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
 
         __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 70359, 46, True)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -365,7 +349,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control263() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
 
@@ -374,8 +357,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBind__control263)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 70467, 305, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -403,7 +385,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control265() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
 
@@ -414,8 +395,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.SetStaticString(2, """ title=""Copy UserName to clipboard"">")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBind__control265)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 71042, 447, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -444,7 +424,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control264() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         Dim __parser As Global.System.Web.UI.IParserAccessor
@@ -459,8 +438,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBinding__control264)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 70872, 660, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -488,14 +466,12 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control266() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
 
         __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 71532, 46, True)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -506,7 +482,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control262() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         Dim __parser As Global.System.Web.UI.IParserAccessor
@@ -532,8 +507,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __parser.AddParsedSubObject(__ctrl3)
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 70405, 1179, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -544,15 +518,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control267() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
 
         __ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 71584, 94, True)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -591,7 +563,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control259() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
 
 
@@ -605,8 +576,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
         __ctrl.AutoPostBackOnFilter = True
         __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -617,7 +587,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control270() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
 
@@ -627,8 +596,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.SetStaticString(1, "                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBind__control270)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 72071, 310, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -674,7 +642,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control268() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
 
 
@@ -687,8 +654,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.DataType = GetType(String)
         __ctrl.AutoPostBackOnFilter = True
         __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -699,7 +665,6 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control273() As Global.System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
 
@@ -709,8 +674,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         AddHandler __ctrl.DataBinding, New Global.System.EventHandler(AddressOf Me.__DataBind__control273)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 72864, 219, False)
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
 End Class

@@ -12,7 +12,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControlSiteLocationLabel() As WebControls.Label
-            Dim result As WebControls.Label
             Dim built As New WebControls.Label()
             ' Assigning the WithEvents field first wires any Handles clause for this control and
             ' lets page code reach it by field name. Each builder is called once, so the field
@@ -28,7 +27,6 @@ Namespace ASP
             ' to control properties. An inline style outranks class-based CSS rules, so these
             ' fonts hold even if a skin sets CssClass.
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "font-family: 'Segoe UI',Tahoma,arial,sans-serif;font-size: 14px; padding-right: 3px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             ' New Object(4) allocates five slots, indices 0 through 4, and all five are filled
             ' below. Every builder in this class uses the same five-slot layout.
             Dim traceData As Object() = New Object(4) {}
@@ -37,19 +35,16 @@ Namespace ASP
             traceData(2) = 47273
             traceData(3) = 154
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control144() As LiteralControl
-            Dim result As LiteralControl
             ' This newline and indentation collapse to a single space in HTML, giving the gap
             ' between the location label and the next icon. Deleting the literal joins them with
             ' no gap.
             Dim built As New LiteralControl(vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
@@ -58,14 +53,12 @@ Namespace ASP
             ' The last slot is True for every LiteralControl in this class and False for every
             ' server control.
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlSharedPrivateImage() As WebControls.Image
-            Dim result As WebControls.Image
             Dim built As New WebControls.Image()
             SharedPrivateImage = built
             built.ApplyStyleSheetSkin(Me)
@@ -78,109 +71,91 @@ Namespace ASP
             ' control property.
             DirectCast(built, IAttributeAccessor).SetAttribute("CausesValidation", "false")
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "width: 14px; height: 14px; margin-bottom: -2px; padding-right: 1px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 47465
             traceData(3) = 223
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control145() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 47688
             traceData(3) = 38
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlSharedPrivateLabel() As WebControls.Label
-            Dim result As WebControls.Label
             Dim built As New WebControls.Label()
             SharedPrivateLabel = built
             built.ApplyStyleSheetSkin(Me)
             built.ID = "SharedPrivateLabel"
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "font-family: 'Segoe UI',Tahoma,arial,sans-serif;font-size: 14px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 47726
             traceData(3) = 135
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control146() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 47861
             traceData(3) = 38
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlPermissionsLabel() As WebControls.Label
-            Dim result As WebControls.Label
             Dim built As New WebControls.Label()
             PermissionsLabel = built
             built.ApplyStyleSheetSkin(Me)
             built.ID = "PermissionsLabel"
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "font-family: 'Segoe UI',Tahoma,arial,sans-serif;font-size: 14px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 47899
             traceData(3) = 133
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control147() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48032
             traceData(3) = 38
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlViewGuideImage() As WebControls.Image
-            Dim result As WebControls.Image
             Dim built As New WebControls.Image()
             ViewGuideImage = built
             built.ApplyStyleSheetSkin(Me)
@@ -188,39 +163,33 @@ Namespace ASP
             built.ImageUrl = "~/images/black-guide-16.png"
             built.ImageAlign = WebControls.ImageAlign.Baseline
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "margin-bottom: -3px; border: 0px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48256
             traceData(3) = 151
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control148() As LiteralControl
-            Dim result As LiteralControl
             ' The surrounding whitespace around "Guide" collapses to single spaces, one between
             ' the icon and the word.
             Dim built As New LiteralControl(vbCrLf & "                                        Guide" & vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48407
             traceData(3) = 85
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlViewGuideButton() As WebControls.LinkButton
-            Dim result As WebControls.LinkButton
             Dim built As New WebControls.LinkButton()
             ViewGuideButton = built
             built.ApplyStyleSheetSkin(Me)
@@ -239,39 +208,33 @@ Namespace ASP
             parser.AddParsedSubObject(guideImage)
             guideText = __BuildControl__control148()
             parser.AddParsedSubObject(guideText)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48070
             traceData(3) = 439
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control149() As LiteralControl
-            Dim result As LiteralControl
             ' The non-breaking space adds width that plain whitespace cannot, because runs of
             ' spaces and newlines collapse to one space.
             Dim built As New LiteralControl("&nbsp;" & vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48509
             traceData(3) = 44
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlPasswordStrengthImage() As WebControls.Image
-            Dim result As WebControls.Image
             Dim built As New WebControls.Image()
             PasswordStrengthImage = built
             built.ApplyStyleSheetSkin(Me)
@@ -279,39 +242,33 @@ Namespace ASP
             built.ImageUrl = "~/images/black-strength-policies-16.png"
             built.ImageAlign = WebControls.ImageAlign.Baseline
             DirectCast(built, IAttributeAccessor).SetAttribute("style", "margin-bottom: -3px; border: 0px;")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48815
             traceData(3) = 170
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control150() As LiteralControl
-            Dim result As LiteralControl
             ' As with the guide text, the icon and "Strength Policy" are separated by one
             ' collapsed space.
             Dim built As New LiteralControl(vbCrLf & "                                        Strength Policy" & vbCrLf & "                                    ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48985
             traceData(3) = 95
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlPasswordStrengthButton() As WebControls.LinkButton
-            Dim result As WebControls.LinkButton
             Dim built As New WebControls.LinkButton()
             PasswordStrengthButton = built
             ' The skin is applied first, so the "stLink" class set below replaces any CssClass the
@@ -332,32 +289,27 @@ Namespace ASP
             parser.AddParsedSubObject(strengthImage)
             strengthText = __BuildControl__control150()
             parser.AddParsedSubObject(strengthText)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 48553
             traceData(3) = 544
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control151() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49097
             traceData(3) = 34
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         ''' <summary>
@@ -366,7 +318,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControlGridHeaderInformation() As HtmlControls.HtmlGenericControl
-            Dim result As HtmlControls.HtmlGenericControl
             ' The tag name given here becomes the rendered element, so the header is a div.
             Dim built As New HtmlControls.HtmlGenericControl("div")
             GridHeaderInformation = built
@@ -432,35 +383,30 @@ Namespace ASP
             parser.AddParsedSubObject(strengthButton)
             trailingLiteral = __BuildControl__control151()
             parser.AddParsedSubObject(trailingLiteral)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 46578
             traceData(3) = 2559
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control152() As LiteralControl
-            Dim result As LiteralControl
             ' This literal only closes a td, tr and table, so the matching opening tags must be
             ' rendered earlier in this code block. Editing one side without the other leaves the
             ' table unbalanced.
             Dim built As New LiteralControl(vbCrLf & "                            </td>" & vbCrLf & "                         </tr>" & vbCrLf & "                         </table>                       " & vbCrLf & "                        " & vbCrLf & "                        ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49137
             traceData(3) = 177
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         ''' <summary>
@@ -469,7 +415,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControlRadCodeBlock2() As RadCodeBlock
-            Dim result As RadCodeBlock
             Dim built As New RadCodeBlock()
             RadCodeBlock2 = built
             built.ID = "RadCodeBlock2"
@@ -502,98 +447,81 @@ Namespace ASP
             parser.AddParsedSubObject(gridHeader)
             trailingLiteral = __BuildControl__control152()
             parser.AddParsedSubObject(trailingLiteral)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 44407
             traceData(3) = 4930
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control153() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & vbCrLf & "                        ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49337
             traceData(3) = 28
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control154() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                        ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49448
             traceData(3) = 26
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control155() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                            ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49561
             traceData(3) = 30
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control156() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49655
             traceData(3) = 34
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control157() As LiteralControl
-            Dim result As LiteralControl
             ' The link text is its own literal, so a LinkButton Text assignment elsewhere would
             ' not replace it while this child exists.
             Dim built As New LiteralControl("Add")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49779
             traceData(3) = 3
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         ''' <summary>
@@ -602,7 +530,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControlAddButton2() As WebControls.LinkButton
-            Dim result As WebControls.LinkButton
             Dim built As New WebControls.LinkButton()
             AddButton2 = built
             built.ApplyStyleSheetSkin(Me)
@@ -614,34 +541,29 @@ Namespace ASP
             Dim buttonText As LiteralControl = __BuildControl__control157()
             Dim parser As IParserAccessor = built
             parser.AddParsedSubObject(buttonText)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49689
             traceData(3) = 110
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control158() As LiteralControl
-            Dim result As LiteralControl
             ' The non-breaking spaces keep the pipe on the same line as the link before it. The
             ' newline after them is the only break point.
             Dim built As New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49799
             traceData(3) = 43
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         ''' <summary>
@@ -650,7 +572,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControlModifyActions2() As HtmlControls.HtmlGenericControl
-            Dim result As HtmlControls.HtmlGenericControl
             Dim built As New HtmlControls.HtmlGenericControl("div")
             ModifyActions2 = built
             built.ID = "ModifyActions2"
@@ -668,53 +589,44 @@ Namespace ASP
             ' The separator after Add lives inside ModifyActions2. Hiding that div removes Add and
             ' its trailing pipe together, so no dangling separator is left before the next link.
             parser.AddParsedSubObject(separator)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49591
             traceData(3) = 257
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control159() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                            ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49848
             traceData(3) = 30
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control160() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl("Documents")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49974
             traceData(3) = 9
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlDocumentsButton2() As WebControls.LinkButton
-            Dim result As WebControls.LinkButton
             Dim built As New WebControls.LinkButton()
             DocumentsButton2 = built
             built.ApplyStyleSheetSkin(Me)
@@ -726,53 +638,44 @@ Namespace ASP
             Dim buttonText As LiteralControl = __BuildControl__control160()
             Dim parser As IParserAccessor = built
             parser.AddParsedSubObject(buttonText)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 49878
             traceData(3) = 122
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control161() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 50000
             traceData(3) = 43
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control162() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl("Permalink")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 50198
             traceData(3) = 9
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControlPermalinkButton2() As WebControls.LinkButton
-            Dim result As WebControls.LinkButton
             Dim built As New WebControls.LinkButton()
             PermalinkButton2 = built
             built.ApplyStyleSheetSkin(Me)
@@ -785,48 +688,40 @@ Namespace ASP
             Dim buttonText As LiteralControl = __BuildControl__control162()
             Dim parser As IParserAccessor = built
             parser.AddParsedSubObject(buttonText)
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 50043
             traceData(3) = 181
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control163() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 50224
             traceData(3) = 43
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control164() As LiteralControl
-            Dim result As LiteralControl
             Dim built As New LiteralControl(vbCrLf & "                                ")
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = built
             traceData(1) = Nothing
             traceData(2) = 50329
             traceData(3) = 34
             traceData(4) = True
-            owner.__PageInspector_SetTraceData(traceData)
-            result = built
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return built
         End Function
 
         ''' <summary>
@@ -834,28 +729,24 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControl__control166() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             ' Only text and italics are set on this first item, with no Value or image, unlike the
             ' action items that follow.
             item.Text = "Grid Layout Actions..."
             item.Font.Italic = True
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = item
             traceData(1) = Nothing
             traceData(2) = 50616
             traceData(3) = 76
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return item
         End Function
 
         <DebuggerNonUserCode>
         Private Function __BuildControl__control167() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             item.Text = "Save Grid Layout"
@@ -866,16 +757,14 @@ Namespace ASP
             ' the application path. Under a virtual directory it still points at the site root's
             ' images folder.
             item.ImageUrl = "/images/black-save-16.png"
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = item
             traceData(1) = Nothing
             traceData(2) = 50734
             traceData(3) = 101
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return item
         End Function
 
         ''' <summary>
@@ -883,7 +772,6 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode>
         Private Function __BuildControl__control168() As RadComboBoxItem
-            Dim result As RadComboBoxItem
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             item.Text = "Reset to 10 Records"
@@ -891,16 +779,14 @@ Namespace ASP
             ' and changing one without the other makes the label and value disagree.
             item.Value = "10"
             item.ImageUrl = "/images/black-bars-10-16.png"
-            Dim owner As passwords_shared_viewpasswords_aspx = Me
             Dim traceData As Object() = New Object(4) {}
             traceData(0) = item
             traceData(1) = Nothing
             traceData(2) = 50877
             traceData(3) = 105
             traceData(4) = False
-            owner.__PageInspector_SetTraceData(traceData)
-            result = item
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return item
         End Function
     End Class
 End Namespace
