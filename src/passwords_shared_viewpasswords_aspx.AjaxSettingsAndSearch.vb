@@ -429,10 +429,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControlRadAjaxManager1() As Telerik.Web.UI.RadAjaxManager
         Dim __ctrl As Telerik.Web.UI.RadAjaxManager = New Telerik.Web.UI.RadAjaxManager()
         RadAjaxManager1 = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
-        CType(__ctrl, System.Web.UI.Control).ID = "RadAjaxManager1"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RadAjaxManager1"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("AsyncPostBackTimeout", "3600")
-        __BuildControl__control14(CType(__ctrl, Telerik.Web.UI.RadAjaxControl).ClientEvents)
+        __BuildControl__control14(__ctrl.ClientEvents)
         __BuildControl__control15(__ctrl.AjaxSettings)
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = __ctrl
@@ -487,17 +487,15 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControlRadComboBox1() As Telerik.Web.UI.RadTextBox
         Dim __ctrl As Telerik.Web.UI.RadTextBox = New Telerik.Web.UI.RadTextBox()
         RadComboBox1 = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
-        CType(__ctrl, System.Web.UI.Control).ID = "RadComboBox1"
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(360.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).Width = size
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RadComboBox1"
+        __ctrl.Width = New System.Web.UI.WebControls.Unit(360.0R, System.Web.UI.WebControls.UnitType.Pixel)
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Filter", "Contains")
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).Skin = "Metro"
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).AutoPostBack = True
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).ClientEvents.OnValueChanged = "showHideLoadingAnimation"
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).TabIndex = 0S
-        size = New System.Web.UI.WebControls.Unit(24.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        CType(__ctrl, Telerik.Web.UI.RadInputControl).Height = size
+        __ctrl.Skin = "Metro"
+        __ctrl.AutoPostBack = True
+        __ctrl.ClientEvents.OnValueChanged = "showHideLoadingAnimation"
+        __ctrl.TabIndex = 0S
+        __ctrl.Height = New System.Web.UI.WebControls.Unit(24.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = __ctrl
         traceData(1) = Nothing
@@ -525,11 +523,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControlLoadingAnimation() As System.Web.UI.WebControls.Image
         Dim __ctrl As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         LoadingAnimation = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "LoadingAnimation"
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.None
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        __ctrl.BorderWidth = size
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.ImageUrl = "~/images/loading.gif"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "position: absolute; top: 25px; left: 362px; display: none;")
         Dim traceData As Object() = New Object(4) {}
@@ -559,11 +556,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Private Function __BuildControlSearchButton() As System.Web.UI.WebControls.ImageButton
         Dim __ctrl As System.Web.UI.WebControls.ImageButton = New System.Web.UI.WebControls.ImageButton()
         SearchButton = __ctrl
-        __ctrl.ApplyStyleSheetSkin(CType(Me, System.Web.UI.Page))
+        __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SearchButton"
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.None
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        __ctrl.BorderWidth = size
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.ImageUrl = "~/images/black-search-16.png"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "position: absolute; top: 24px; left: 362px;")
         Dim traceData As Object() = New Object(4) {}

@@ -255,7 +255,7 @@ Namespace ASP
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(literal.BindingContainer, GridItem)
             literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlAttributeEncode(HttpUtility.JavaScriptStringEncode(Me.Eval("GenericField1").ToString()).Replace("%", "\u0025")), CultureInfo.CurrentCulture))
-            literal.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString())) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField1"))), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField1"))), CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode>

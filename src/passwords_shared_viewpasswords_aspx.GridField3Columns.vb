@@ -75,12 +75,12 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim column As New GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control315), Nothing)
         column.DataField = "GenericField3"
-        CType(column, GridColumn).UniqueName = "GenericField3Password"
-        CType(column, GridColumn).SortExpression = "GenericField3"
-        CType(column, GridColumn).HeaderText = "Field 3"
-        CType(column, GridColumn).DataType = GetType(String)
-        CType(column, GridColumn).AutoPostBackOnFilter = True
-        CType(column, GridColumn).CurrentFilterFunction = GridKnownFunction.Contains
+        column.UniqueName = "GenericField3Password"
+        column.SortExpression = "GenericField3"
+        column.HeaderText = "Field 3"
+        column.DataType = GetType(String)
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
         Return column
     End Function
 
@@ -187,14 +187,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim column As New GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control321), Nothing)
         column.DataField = "GenericField3"
-        CType(column, GridColumn).UniqueName = "GenericField3URL1"
-        CType(column, GridColumn).SortExpression = "GenericField3"
-        CType(column, GridColumn).HeaderText = "Field 3"
-        CType(column, GridColumn).DataType = GetType(String)
-        CType(column, GridColumn).AutoPostBackOnFilter = True
-        CType(column, GridColumn).CurrentFilterFunction = GridKnownFunction.Contains
-        CType(column, GridColumn).HeaderStyle.HorizontalAlign = HorizontalAlign.Center
-        CType(column, GridColumn).ItemStyle.HorizontalAlign = HorizontalAlign.Center
+        column.UniqueName = "GenericField3URL1"
+        column.SortExpression = "GenericField3"
+        column.HeaderText = "Field 3"
+        column.DataType = GetType(String)
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
+        column.HeaderStyle.HorizontalAlign = HorizontalAlign.Center
+        column.ItemStyle.HorizontalAlign = HorizontalAlign.Center
         Return column
     End Function
 
@@ -214,7 +214,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim urlLink As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         Dim gridRow As GridItem = CType(urlLink.BindingContainer, GridItem)
         urlLink.SetDataBoundString(0, EncodeForScriptHref(Me.Eval("GenericField3")))
-        urlLink.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString())) Is DBNull.Value Or DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField3"))), CultureInfo.CurrentCulture))
+        urlLink.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString()) Is DBNull.Value Or DataBinder.Eval(gridRow.DataItem, "GenericField3").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField3"))), CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -229,12 +229,12 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim column As New GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control328), Nothing)
         column.DataField = "GenericField3"
-        CType(column, GridColumn).UniqueName = "GenericField3URL2"
-        CType(column, GridColumn).SortExpression = "GenericField3"
-        CType(column, GridColumn).HeaderText = "Field 3"
-        CType(column, GridColumn).DataType = GetType(String)
-        CType(column, GridColumn).AutoPostBackOnFilter = True
-        CType(column, GridColumn).CurrentFilterFunction = GridKnownFunction.Contains
+        column.UniqueName = "GenericField3URL2"
+        column.SortExpression = "GenericField3"
+        column.HeaderText = "Field 3"
+        column.DataType = GetType(String)
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
         Return column
     End Function
 
@@ -245,17 +245,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control330() As GridDateTimeColumn
         Dim column As New GridDateTimeColumn()
-        CType(column, GridBoundColumn).DataField = "GenericField3"
-        CType(column, GridColumn).UniqueName = "GenericField3Date"
-        CType(column, GridColumn).SortExpression = "GenericField3"
-        CType(column, GridColumn).HeaderText = "Field 3"
-        CType(column, GridColumn).DataType = GetType(DateTime)
-        CType(column, GridEditableColumn).ConvertEmptyStringToNull = True
-        CType(column, GridColumn).ItemStyle.Width = New Unit(140.0, UnitType.Pixel)
-        CType(column, GridColumn).HeaderStyle.Width = New Unit(140.0, UnitType.Pixel)
-        CType(column, GridColumn).FilterControlWidth = New Unit(110.0, UnitType.Pixel)
-        CType(column, GridColumn).AutoPostBackOnFilter = True
-        CType(column, GridColumn).CurrentFilterFunction = GridKnownFunction.Contains
+        column.DataField = "GenericField3"
+        column.UniqueName = "GenericField3Date"
+        column.SortExpression = "GenericField3"
+        column.HeaderText = "Field 3"
+        column.DataType = GetType(DateTime)
+        column.ConvertEmptyStringToNull = True
+        column.ItemStyle.Width = New Unit(140.0, UnitType.Pixel)
+        column.HeaderStyle.Width = New Unit(140.0, UnitType.Pixel)
+        column.FilterControlWidth = New Unit(110.0, UnitType.Pixel)
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
         Return column
     End Function
 
@@ -292,12 +292,12 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim column As New GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control332), Nothing)
         column.DataField = "GenericField4"
-        CType(column, GridColumn).UniqueName = "GenericField4"
-        CType(column, GridColumn).SortExpression = "GenericField4"
-        CType(column, GridColumn).HeaderText = "Field 4"
-        CType(column, GridColumn).DataType = GetType(String)
-        CType(column, GridColumn).AutoPostBackOnFilter = True
-        CType(column, GridColumn).CurrentFilterFunction = GridKnownFunction.Contains
+        column.UniqueName = "GenericField4"
+        column.SortExpression = "GenericField4"
+        column.HeaderText = "Field 4"
+        column.DataType = GetType(String)
+        column.AutoPostBackOnFilter = True
+        column.CurrentFilterFunction = GridKnownFunction.Contains
         Return column
     End Function
 

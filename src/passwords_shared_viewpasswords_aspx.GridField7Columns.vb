@@ -291,7 +291,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         target.SetDataBoundString(0, LaunchUrlArgument(Me.Eval("GenericField7")))
-        target.SetDataBoundString(1, Global.System.Convert.ToString(IIf(CObj(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString)) Is System.DBNull.Value Or Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField7"))), Global.System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) Is System.DBNull.Value Or Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField7"))), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -356,9 +356,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control412(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim UARAccountNameLiteralControl As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control413
+        Dim GenericField8LiteralControl As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control413
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(UARAccountNameLiteralControl)
+        __parser.AddParsedSubObject(GenericField8LiteralControl)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -496,8 +496,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     End Function
     
     Private Shared Function LaunchUrlArgument(ByVal value As Object) As String
-        Dim text As String = Global.System.Convert.ToString(value, Global.System.Globalization.CultureInfo.CurrentCulture)
-        Return Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
+        Return Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(value, Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
     
 End Class

@@ -34,19 +34,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control636() As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
-        ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
         Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+        __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        __ctrl = ctrl
         __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control637), Nothing)
         __ctrl.DataField = "Description"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).UniqueName = "Description"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).SortExpression = "Description"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).HeaderText = "Description"
-        CType(__ctrl, Global.Telerik.Web.UI.GridColumn).DataType = GetType(String)
-        __BuildControl__control648(CType(__ctrl, Global.Telerik.Web.UI.GridColumn).ItemStyle)
-        Return ctrl
+        __ctrl.UniqueName = "Description"
+        __ctrl.SortExpression = "Description"
+        __ctrl.HeaderText = "Description"
+        __ctrl.DataType = GetType(String)
+        __BuildControl__control648(__ctrl.ItemStyle)
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -106,12 +104,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlRadGrid2() As Global.Telerik.Web.UI.RadGrid
-        Dim ctrl As Global.Telerik.Web.UI.RadGrid
-        ctrl = New Global.Telerik.Web.UI.RadGrid()
-        Me.RadGrid2 = ctrl
         Dim __ctrl As Global.Telerik.Web.UI.RadGrid
+        __ctrl = New Global.Telerik.Web.UI.RadGrid()
+        Me.RadGrid2 = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "RadGrid2"
         __ctrl.AllowPaging = True
@@ -127,7 +123,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __BuildControl__control650(__ctrl.ClientSettings)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 154497, 3733, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -162,12 +158,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlRefreshAuditingButton() As Global.System.Web.UI.WebControls.LinkButton
-        Dim ctrl As Global.System.Web.UI.WebControls.LinkButton
-        ctrl = New Global.System.Web.UI.WebControls.LinkButton()
-        Me.RefreshAuditingButton = ctrl
         Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
+        Me.RefreshAuditingButton = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "RefreshAuditingButton"
         __ctrl.CssClass = "stLink"
@@ -177,7 +171,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __parser.AddParsedSubObject(__BuildControl__control655())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 158411, 161, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -192,129 +186,113 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control658() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Grid Layout Actions..."
-        CType(__ctrl, Global.System.Web.UI.WebControls.WebControl).Font.Italic = True
+        __ctrl.Font.Italic = True
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 158872, 76, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control659() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Save Grid Layout"
         __ctrl.Value = "Save"
         __ctrl.ImageUrl = "/images/black-save-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 158990, 101, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control660() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to 10 Records"
         __ctrl.Value = "10"
         __ctrl.ImageUrl = "/images/black-bars-10-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159133, 105, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control661() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to 20 Records"
         __ctrl.Value = "20"
         __ctrl.ImageUrl = "/images/black-bars-20-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159280, 105, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control662() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to 30 Records"
         __ctrl.Value = "30"
         __ctrl.ImageUrl = "/images/black-bars-30-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159427, 105, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control663() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to 40 Records"
         __ctrl.Value = "40"
         __ctrl.ImageUrl = "/images/black-bars-40-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159574, 105, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control664() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to 50 Records"
         __ctrl.Value = "50"
         __ctrl.ImageUrl = "/images/black-bars-50-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159721, 105, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control665() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
+        __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem()
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.Text = "Reset to All Records"
         __ctrl.Value = "0"
         __ctrl.ImageUrl = "/images/black-bars-all-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 159868, 106, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -332,12 +310,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlGridActionsComboBox3() As Global.Telerik.Web.UI.RadComboBox
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBox
-        ctrl = New Global.Telerik.Web.UI.RadComboBox()
-        Me.GridActionsComboBox3 = ctrl
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
+        __ctrl = New Global.Telerik.Web.UI.RadComboBox()
+        Me.GridActionsComboBox3 = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "GridActionsComboBox3"
         __ctrl.Skin = "Metro"
@@ -348,7 +324,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __BuildControl__control657(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 158619, 1457, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -363,12 +339,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlGridActions3() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
-        Me.GridActions3 = ctrl
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GridActions3 = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ID = "GridActions3"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:inline;")
 
@@ -380,7 +354,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __parser.AddParsedSubObject(__BuildControl__control666())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 158315, 1797, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -395,12 +369,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlRecentActivityPanel() As Global.Telerik.Web.UI.RadAjaxPanel
-        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel
-        ctrl = New Global.Telerik.Web.UI.RadAjaxPanel()
-        Me.RecentActivityPanel = ctrl
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.RecentActivityPanel = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "RecentActivityPanel"
 
@@ -418,7 +390,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __parser.AddParsedSubObject(__BuildControl__control667())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 153711, 6482, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
@@ -451,12 +423,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlChartPanel() As Global.Telerik.Web.UI.RadAjaxPanel
-        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel
-        ctrl = New Global.Telerik.Web.UI.RadAjaxPanel()
-        Me.ChartPanel = ctrl
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel
+        __ctrl = New Global.Telerik.Web.UI.RadAjaxPanel()
+        Me.ChartPanel = __ctrl
 
-        __ctrl = ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "ChartPanel"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Scrolling", "None")
@@ -467,7 +437,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __parser.AddParsedSubObject(__BuildControl__control669())
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 160771, 1464, False})
 
-        Return ctrl
+        Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

@@ -24,7 +24,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         ' The skin is applied before the properties below so that those explicit values override
         ' any theme values for this item.
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Reset to 20 Records"
 
@@ -45,7 +45,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Reset to 30 Records"
 
@@ -64,7 +64,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Reset to 40 Records"
 
@@ -83,7 +83,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Reset to 50 Records"
 
@@ -102,7 +102,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Reset to All Records"
 
@@ -159,14 +159,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Me.GridActionsComboBox2 = __ctrl
         ' The skin is applied before ID, Skin and Width are set, so those settings win over any
         ' theme values.
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
         ' The ID ties the posted selection to this control on postback. Renaming it also changes
         ' the client-side id that scripts may look up.
-        CType(__ctrl, System.Web.UI.Control).ID = "GridActionsComboBox2"
+        __ctrl.ID = "GridActionsComboBox2"
 
-        CType(__ctrl, Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
+        __ctrl.Skin = "Metro"
 
-        CType(__ctrl, Telerik.Web.UI.RadDataBoundControl).Width = New Unit(160.0R, UnitType.Pixel)
+        __ctrl.Width = New Unit(160.0R, UnitType.Pixel)
 
         ' This names a client-side script function that runs before the selection changes. It must
         ' exist on the page, and it can cancel the change, and with it the postback.
@@ -261,14 +261,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         ' This item is first and sets no Value, so it is shown as the prompt until the user picks
         ' an action.
         __ctrl.Text = "List Administrator Actions..."
 
         ' Italic text sets the prompt apart from the real actions below it.
-        CType(__ctrl, System.Web.UI.WebControls.WebControl).Font.Italic = True
+        __ctrl.Font.Italic = True
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52363, 83, False})
 
@@ -281,14 +281,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "PASSWORD LIST ACTIONS"
 
         ' A separator cannot be selected, so this heading never triggers a postback.
         __ctrl.IsSeparator = True
 
-        CType(__ctrl, System.Web.UI.WebControls.WebControl).CssClass = "BaseColor"
+        __ctrl.CssClass = "BaseColor"
 
         ' The !important is needed to override the skin's item height. The white text is meant to
         ' sit on the BaseColor background.
@@ -305,14 +305,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Bulk Delete Selected Passwords"
 
         __ctrl.Value = "BulkDelete"
 
         ' The item starts disabled, so it cannot be chosen until something enables it.
-        CType(__ctrl, Telerik.Web.UI.ControlItem).Enabled = False
+        __ctrl.Enabled = False
 
         __ctrl.ImageUrl = "/images/black-delete-16.png"
 
@@ -327,7 +327,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Bulk Permissions for Individual Passwords"
 
@@ -346,7 +346,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Bulk Update Passwords"
 
@@ -365,7 +365,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Bulk Update Password Reset Options"
 
@@ -384,7 +384,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Convert to Shared Password List"
 
@@ -403,7 +403,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Delete Password List"
 
@@ -422,7 +422,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Edit Password List Properties"
 
@@ -441,7 +441,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Import Passwords"
 
@@ -460,7 +460,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Save Password List as Template"
 
@@ -479,7 +479,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Toggle Visibility of Delete Checkboxes"
 
@@ -498,7 +498,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Toggle Visibility of Web API IDs"
 
@@ -517,7 +517,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "View Password List Permissions"
 
@@ -536,7 +536,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "View Recycle Bin"
 
@@ -555,13 +555,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "EXPORT"
 
         __ctrl.IsSeparator = True
 
-        CType(__ctrl, System.Web.UI.WebControls.WebControl).CssClass = "BaseColor"
+        __ctrl.CssClass = "BaseColor"
 
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 16px !important; color: white;")
 
@@ -576,7 +576,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "All Password History Report"
 
@@ -595,7 +595,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "All Passwords Report"
 
@@ -614,7 +614,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Enumerated Permissions Report"
 
@@ -633,7 +633,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Password Strength Report"
 
@@ -652,7 +652,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __ctrl As New Telerik.Web.UI.RadComboBoxItem
 
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        __ctrl.ApplyStyleSheetSkin(Me)
 
         __ctrl.Text = "Standard Permissions Report"
 
@@ -746,13 +746,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __ctrl As New Telerik.Web.UI.RadComboBox
 
         Me.ListAdminActionsComboBox2 = __ctrl
-        CType(__ctrl, System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, System.Web.UI.Control).ID = "ListAdminActionsComboBox2"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "ListAdminActionsComboBox2"
 
-        CType(__ctrl, Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
+        __ctrl.Skin = "Metro"
 
         ' This menu is wider than the 160 px page-size menu so the longer action labels fit.
-        CType(__ctrl, Telerik.Web.UI.RadDataBoundControl).Width = New Unit(290.0R, UnitType.Pixel)
+        __ctrl.Width = New Unit(290.0R, UnitType.Pixel)
 
         ' Choosing an action posts back at once, just as the page-size menu does.
         __ctrl.AutoPostBack = True
