@@ -8,11 +8,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlouterPageContainer() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim container As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
-        outerPageContainer = container
-        container.ID = "outerPageContainer"
-        CType(container, System.Web.UI.IAttributeAccessor).SetAttribute("class", "outerPageContainer")
-        CType(container, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%;")
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        outerPageContainer = __ctrl
+        __ctrl.ID = "outerPageContainer"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "outerPageContainer")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%;")
         Dim literal122 As System.Web.UI.LiteralControl = __BuildControl__control122()
         Dim genericField1VisibleCtl As System.Web.UI.WebControls.CheckBox
         Dim exportPermissionsButtonCtl As System.Web.UI.WebControls.LinkButton
@@ -119,7 +119,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim literal720 As System.Web.UI.LiteralControl
         Dim exportHistoryButtonCtl As System.Web.UI.WebControls.LinkButton
         Dim literal722 As System.Web.UI.LiteralControl
-        Dim parser As System.Web.UI.IParserAccessor = container
+        Dim parser As System.Web.UI.IParserAccessor = __ctrl
         parser.AddParsedSubObject(literal122)
         mainPanelCtl = __BuildControlMainPanel()
         parser.AddParsedSubObject(mainPanelCtl)
@@ -341,8 +341,8 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         parser.AddParsedSubObject(addAuditLinkCtl)
         literal730 = __BuildControl__control730()
         parser.AddParsedSubObject(literal730)
-        Me.__PageInspector_SetTraceData(New Object() {container, Nothing, 41958, 131213, False})
-        Return container
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41958, 131213, False})
+        Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

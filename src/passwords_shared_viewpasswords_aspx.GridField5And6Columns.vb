@@ -36,15 +36,15 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control359(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField5Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField5Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -138,13 +138,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control362(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, JavaScriptHrefArgument(Me.Eval("GenericField5")))
+        target.SetDataBoundString(0, JavaScriptHrefArgument(Me.Eval("GenericField5")))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -179,11 +179,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control363(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin classic binding
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
+        Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender,System.Web.UI.WebControls.Image)
-        InRowVar_gridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString()), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()), System.Globalization.CultureInfo.CurrentCulture)
         
         'End classic binding
     End Sub
@@ -238,11 +238,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control365(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin classic binding
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
+        Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender,System.Web.UI.WebControls.Image)
-        InRowVar_gridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString()) = "", "True", "False"),Boolean)
+        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()) = "", "True", "False"),Boolean)
         
         'End classic binding
     End Sub
@@ -368,13 +368,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control369(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, JavaScriptHrefArgument(Me.Eval("GenericField5")))
+        target.SetDataBoundString(0, JavaScriptHrefArgument(Me.Eval("GenericField5")))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(CObj(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString())) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField5").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField5"))), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField5"))), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -499,11 +499,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control373(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField6").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField6").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -600,11 +600,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control378(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, System.Convert.ToString(MaskPassword(Me.Eval("GenericField6").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(MaskPassword(Me.Eval("GenericField6").ToString()), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -648,13 +648,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control377(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin classic binding
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
+        Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.LinkButton = CType(sender,System.Web.UI.WebControls.LinkButton)
-        InRowVar_gridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
         target.Attributes("hiddenValues") = System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), "", MaskPassword(Me.Eval("GenericField6").ToString()), GetPasswordStrengthText2(Me.Eval("GenericField6").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString())), System.Globalization.CultureInfo.CurrentCulture)
         
-        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "false", "true"),Boolean)
+        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) = "", "false", "true"),Boolean)
         
         'End classic binding
     End Sub
@@ -693,15 +693,15 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control379(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordID")), System.Globalization.CultureInfo.CurrentCulture))
         
-        container.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField6Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(2, System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "GenericField6Password", System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -795,13 +795,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control382(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, LaunchUrlArgument(Me.Eval("GenericField6")))
+        target.SetDataBoundString(0, LaunchUrlArgument(Me.Eval("GenericField6")))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         
@@ -836,11 +836,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control383(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin classic binding
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
+        Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender,System.Web.UI.WebControls.Image)
-        InRowVar_gridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()), System.Globalization.CultureInfo.CurrentCulture)
         
         'End classic binding
     End Sub
@@ -895,11 +895,11 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBinding__control385(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin classic binding
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
+        Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender,System.Web.UI.WebControls.Image)
-        InRowVar_gridItem = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString()) = "", "True", "False"),Boolean)
+        target.Visible = CType(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) = "", "True", "False"),Boolean)
         
         'End classic binding
     End Sub
@@ -1025,13 +1025,13 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control389(ByVal sender As Object, ByVal e As System.EventArgs)
         
         'Begin Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE STARTS]
-        Dim InRowVar_gridItem As Telerik.Web.UI.GridItem
-        Dim container As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
-        InRowVar_gridItem = CType(container.BindingContainer,Telerik.Web.UI.GridItem)
+        Dim Container As Telerik.Web.UI.GridItem
+        Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
+        Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         
-        container.SetDataBoundString(0, LaunchUrlArgument(Me.Eval("GenericField6")))
+        target.SetDataBoundString(0, LaunchUrlArgument(Me.Eval("GenericField6")))
         
-        container.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(CObj(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString())) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(InRowVar_gridItem.DataItem, "GenericField6").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField6"))), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField6").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField6"))), System.Globalization.CultureInfo.CurrentCulture))
         
         'End Page.DataBinder.GetDataItemCallback() [COMPILER GENERATED CODE ENDS]
         

@@ -103,26 +103,26 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control441(ByVal __ctrl As System.Web.UI.Control)
-        Dim Tmp1 As System.Web.UI.DataBoundLiteralControl
-        Dim Tmp2 As System.Web.UI.WebControls.Image
-        Dim Tmp3 As System.Web.UI.LiteralControl
-        Dim Tmp4 As System.Web.UI.WebControls.Image
-        Dim Tmp5 As System.Web.UI.LiteralControl
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl2 As System.Web.UI.WebControls.Image
+        Dim __ctrl3 As System.Web.UI.LiteralControl
+        Dim __ctrl4 As System.Web.UI.WebControls.Image
+        Dim __ctrl5 As System.Web.UI.LiteralControl
 
-        Tmp1 = Me.__BuildControl__control442()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp1)
+        __ctrl1 = Me.__BuildControl__control442()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
-        Tmp2 = Me.__BuildControl__control443()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp2)
+        __ctrl2 = Me.__BuildControl__control443()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl2)
 
-        Tmp3 = Me.__BuildControl__control444()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp3)
+        __ctrl3 = Me.__BuildControl__control444()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl3)
 
-        Tmp4 = Me.__BuildControl__control445()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp4)
+        __ctrl4 = Me.__BuildControl__control445()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl4)
 
-        Tmp5 = Me.__BuildControl__control446()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp5)
+        __ctrl5 = Me.__BuildControl__control446()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl5)
 
     End Sub
 
@@ -200,10 +200,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control448(ByVal __ctrl As System.Web.UI.Control)
-        Dim Tmp6 As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
 
-        Tmp6 = Me.__BuildControl__control449()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp6)
+        __ctrl1 = Me.__BuildControl__control449()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
     End Sub
 
@@ -305,10 +305,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control452(ByVal __ctrl As System.Web.UI.Control)
-        Dim Tmp7 As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
 
-        Tmp7 = Me.__BuildControl__control453()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp7)
+        __ctrl1 = Me.__BuildControl__control453()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
     End Sub
 
@@ -410,10 +410,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
         __ctrl.Attributes("Style") = "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        Dim Tmp8 As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
 
-        Tmp8 = Me.__BuildControl__control458()
-        __parser.AddParsedSubObject(Tmp8)
+        __ctrl1 = Me.__BuildControl__control458()
+        __parser.AddParsedSubObject(__ctrl1)
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control457
 
@@ -487,18 +487,18 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control455(ByVal __ctrl As System.Web.UI.Control)
-        Dim Tmp9 As System.Web.UI.LiteralControl
-        Dim Tmp10 As System.Web.UI.WebControls.LinkButton
-        Dim Tmp11 As System.Web.UI.DataBoundLiteralControl
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+        Dim __ctrl2 As System.Web.UI.WebControls.LinkButton
+        Dim __ctrl3 As System.Web.UI.DataBoundLiteralControl
 
-        Tmp9 = Me.__BuildControl__control456()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp9)
+        __ctrl1 = Me.__BuildControl__control456()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
-        Tmp10 = Me.__BuildControl__control457()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp10)
+        __ctrl2 = Me.__BuildControl__control457()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl2)
 
-        Tmp11 = Me.__BuildControl__control459()
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(Tmp11)
+        __ctrl3 = Me.__BuildControl__control459()
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl3)
 
     End Sub
 
@@ -651,8 +651,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     End Function
 
     Private Shared Function ToScriptHrefArgument(ByVal value As Object) As String
-        Dim text As String = System.Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture)
-        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
+        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
 
 End Class

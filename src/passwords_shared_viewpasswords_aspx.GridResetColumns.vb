@@ -10,25 +10,25 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control519()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control519()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __class520 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control520()
+        Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control520()
 
-        __parser.AddParsedSubObject(__class520)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post527 As System.Web.UI.LiteralControl = __BuildControl__control527()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control527()
 
-        __parser.AddParsedSubObject(__post527)
+        __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __class528 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control528()
+        Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control528()
 
-        __parser.AddParsedSubObject(__class528)
+        __parser.AddParsedSubObject(__ctrl4)
 
-        Dim __post534 As System.Web.UI.LiteralControl = __BuildControl__control534()
+        Dim __ctrl5 As System.Web.UI.LiteralControl = __BuildControl__control534()
 
-        __parser.AddParsedSubObject(__post534)
+        __parser.AddParsedSubObject(__ctrl5)
 
     End Sub
 
@@ -203,9 +203,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim __PageInspector_Control As System.Web.UI.DataBoundLiteralControl = __BuildControl__control541()
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = __BuildControl__control541()
 
-        __parser.AddParsedSubObject(__PageInspector_Control)
+        __parser.AddParsedSubObject(__ctrl1)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 142262, 259, False})
         Return __ctrl
@@ -238,25 +238,25 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control537()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control537()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __imgbutton As System.Web.UI.WebControls.ImageButton = __BuildControl__control538()
+        Dim __ctrl2 As System.Web.UI.WebControls.ImageButton = __BuildControl__control538()
 
-        __parser.AddParsedSubObject(__imgbutton)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post539 As System.Web.UI.LiteralControl = __BuildControl__control539()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control539()
 
-        __parser.AddParsedSubObject(__post539)
+        __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __tooltip As Telerik.Web.UI.RadToolTip = __BuildControl__control540()
+        Dim __ctrl4 As Telerik.Web.UI.RadToolTip = __BuildControl__control540()
 
-        __parser.AddParsedSubObject(__tooltip)
+        __parser.AddParsedSubObject(__ctrl4)
 
-        Dim __post542 As System.Web.UI.LiteralControl = __BuildControl__control542()
+        Dim __ctrl5 As System.Web.UI.LiteralControl = __BuildControl__control542()
 
-        __parser.AddParsedSubObject(__post542)
+        __parser.AddParsedSubObject(__ctrl5)
 
     End Sub
 
@@ -361,9 +361,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim __PageInspector_Control As System.Web.UI.DataBoundLiteralControl = __BuildControl__control547()
+        Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = __BuildControl__control547()
 
-        __parser.AddParsedSubObject(__PageInspector_Control)
+        __parser.AddParsedSubObject(__ctrl1)
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control546
 
@@ -410,17 +410,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control545()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control545()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __link As System.Web.UI.WebControls.LinkButton = __BuildControl__control546()
+        Dim __ctrl2 As System.Web.UI.WebControls.LinkButton = __BuildControl__control546()
 
-        __parser.AddParsedSubObject(__link)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post548 As System.Web.UI.LiteralControl = __BuildControl__control548()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control548()
 
-        __parser.AddParsedSubObject(__post548)
+        __parser.AddParsedSubObject(__ctrl3)
 
     End Sub
 
@@ -534,7 +534,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As Telerik.Web.UI.GridItem
         container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __ctrl.ImageUrl = Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(CType(container.DataItem, Object), "PasswordResetEnabled").ToString() = "False", "/images/no.png", "/images/yes.png"), System.Globalization.CultureInfo.CurrentCulture)
+        __ctrl.ImageUrl = Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(container.DataItem, "PasswordResetEnabled").ToString() = "False", "/images/no.png", "/images/yes.png"), System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
 
@@ -568,17 +568,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control554()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control554()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __img As System.Web.UI.WebControls.Image = __BuildControl__control555()
+        Dim __ctrl2 As System.Web.UI.WebControls.Image = __BuildControl__control555()
 
-        __parser.AddParsedSubObject(__img)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post556 As System.Web.UI.LiteralControl = __BuildControl__control556()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control556()
 
-        __parser.AddParsedSubObject(__post556)
+        __parser.AddParsedSubObject(__ctrl3)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 143978, 418, False})
         Return __ctrl
@@ -721,25 +721,25 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control559()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control559()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __img As System.Web.UI.WebControls.Image = __BuildControl__control560()
+        Dim __ctrl2 As System.Web.UI.WebControls.Image = __BuildControl__control560()
 
-        __parser.AddParsedSubObject(__img)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post561 As System.Web.UI.LiteralControl = __BuildControl__control561()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control561()
 
-        __parser.AddParsedSubObject(__post561)
+        __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __tooltip As Telerik.Web.UI.RadToolTip = __BuildControl__control562()
+        Dim __ctrl4 As Telerik.Web.UI.RadToolTip = __BuildControl__control562()
 
-        __parser.AddParsedSubObject(__tooltip)
+        __parser.AddParsedSubObject(__ctrl4)
 
-        Dim __post563 As System.Web.UI.LiteralControl = __BuildControl__control563()
+        Dim __ctrl5 As System.Web.UI.LiteralControl = __BuildControl__control563()
 
-        __parser.AddParsedSubObject(__post563)
+        __parser.AddParsedSubObject(__ctrl5)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 144443, 641, False})
         Return __ctrl
@@ -772,25 +772,25 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        Dim __post As System.Web.UI.LiteralControl = __BuildControl__control552()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = __BuildControl__control552()
 
-        __parser.AddParsedSubObject(__post)
+        __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __resetstatusdiv As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control553()
+        Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control553()
 
-        __parser.AddParsedSubObject(__resetstatusdiv)
+        __parser.AddParsedSubObject(__ctrl2)
 
-        Dim __post557 As System.Web.UI.LiteralControl = __BuildControl__control557()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = __BuildControl__control557()
 
-        __parser.AddParsedSubObject(__post557)
+        __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __unmanaged As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control558()
+        Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlGenericControl = __BuildControl__control558()
 
-        __parser.AddParsedSubObject(__unmanaged)
+        __parser.AddParsedSubObject(__ctrl4)
 
-        Dim __post564 As System.Web.UI.LiteralControl = __BuildControl__control564()
+        Dim __ctrl5 As System.Web.UI.LiteralControl = __BuildControl__control564()
 
-        __parser.AddParsedSubObject(__post564)
+        __parser.AddParsedSubObject(__ctrl5)
 
     End Sub
 

@@ -348,17 +348,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim listOfControls As System.Web.UI.LiteralControl = Me.__BuildControl__control203()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control203()
 
-        parser.AddParsedSubObject(listOfControls)
+        parser.AddParsedSubObject(__ctrl1)
 
-        Dim listOfControls1 As Telerik.Web.UI.RadGrid = Me.__BuildControlRadGrid1()
+        Dim __ctrl2 As Telerik.Web.UI.RadGrid = Me.__BuildControlRadGrid1()
 
-        parser.AddParsedSubObject(listOfControls1)
+        parser.AddParsedSubObject(__ctrl2)
 
-        Dim listOfControls2 As System.Web.UI.LiteralControl = Me.__BuildControl__control573()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = Me.__BuildControl__control573()
 
-        parser.AddParsedSubObject(listOfControls2)
+        parser.AddParsedSubObject(__ctrl3)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56116, 90658, False})
 
@@ -434,9 +434,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         __ctrl.CausesValidation = False
 
-        Dim listOfControls As System.Web.UI.LiteralControl = Me.__BuildControl__control578()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control578()
 
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(listOfControls)
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 147118, 109, False})
 
@@ -466,17 +466,17 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
 
-        Dim listOfControls As System.Web.UI.LiteralControl = Me.__BuildControl__control577()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control577()
 
-        parser.AddParsedSubObject(listOfControls)
+        parser.AddParsedSubObject(__ctrl1)
 
-        Dim listOfControls1 As System.Web.UI.WebControls.LinkButton = Me.__BuildControlAddButton()
+        Dim __ctrl2 As System.Web.UI.WebControls.LinkButton = Me.__BuildControlAddButton()
 
-        parser.AddParsedSubObject(listOfControls1)
+        parser.AddParsedSubObject(__ctrl2)
 
-        Dim listOfControls2 As System.Web.UI.LiteralControl = Me.__BuildControl__control579()
+        Dim __ctrl3 As System.Web.UI.LiteralControl = Me.__BuildControl__control579()
 
-        parser.AddParsedSubObject(listOfControls2)
+        parser.AddParsedSubObject(__ctrl3)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 147021, 255, False})
 
@@ -519,9 +519,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         __ctrl.CausesValidation = False
 
-        Dim listOfControls As System.Web.UI.LiteralControl = Me.__BuildControl__control581()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control581()
 
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(listOfControls)
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 147306, 121, False})
 
@@ -566,9 +566,9 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         __ctrl.OnClientClick = "openPasswordListPermalink(); return false;"
 
-        Dim listOfControls As System.Web.UI.LiteralControl = Me.__BuildControl__control583()
+        Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control583()
 
-        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(listOfControls)
+        CType(__ctrl, System.Web.UI.IParserAccessor).AddParsedSubObject(__ctrl1)
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 147470, 180, False})
 
