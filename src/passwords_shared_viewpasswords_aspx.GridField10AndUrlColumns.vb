@@ -71,8 +71,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     End Function
 
     Private Shared Function EncodeForScriptHref(ByVal value As Object) As String
-        Dim text As String = Convert.ToString(value, CultureInfo.CurrentCulture)
-        Return HttpUtility.HtmlAttributeEncode(HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
+        Return HttpUtility.HtmlAttributeEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(value, CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
 
     Public Sub __DataBind__control469(ByVal sender As Object, ByVal e As EventArgs)

@@ -465,8 +465,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     End Sub
 
     Private Function ScriptUrlArgument(ByVal value As Object) As String
-        Dim text As String = Global.System.Convert.ToString(value, Global.System.Globalization.CultureInfo.CurrentCulture)
-        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
+        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(value, Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
 
     '''<summary>

@@ -378,8 +378,7 @@ Partial Class passwords_shared_viewpasswords_aspx
     End Function
 
     Private Function EncodeForScriptUrlArgument(ByVal value As Object) As String
-        Dim text As String = System.Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture)
-        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(text).Replace("%", "%25"))
+        Return System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
 
 End Class

@@ -106,22 +106,14 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control586(ByVal items As RadComboBoxItemCollection)
-        Dim item1 As RadComboBoxItem = __BuildControl__control587()
-        items.Add(item1)
-        Dim item2 As RadComboBoxItem = __BuildControl__control588()
-        items.Add(item2)
-        Dim item3 As RadComboBoxItem = __BuildControl__control589()
-        items.Add(item3)
-        Dim item4 As RadComboBoxItem = __BuildControl__control590()
-        items.Add(item4)
-        Dim item5 As RadComboBoxItem = __BuildControl__control591()
-        items.Add(item5)
-        Dim item6 As RadComboBoxItem = __BuildControl__control592()
-        items.Add(item6)
-        Dim item7 As RadComboBoxItem = __BuildControl__control593()
-        items.Add(item7)
-        Dim item8 As RadComboBoxItem = __BuildControl__control594()
-        items.Add(item8)
+        items.Add(__BuildControl__control587())
+        items.Add(__BuildControl__control588())
+        items.Add(__BuildControl__control589())
+        items.Add(__BuildControl__control590())
+        items.Add(__BuildControl__control591())
+        items.Add(__BuildControl__control592())
+        items.Add(__BuildControl__control593())
+        items.Add(__BuildControl__control594())
     End Sub
 
     <DebuggerNonUserCode()>
@@ -153,15 +145,10 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Me.GridActions = div
         div.ID = "GridActions"
         CType(div, IAttributeAccessor).SetAttribute("style", "display:inline;")
-        Dim leadingLiteral As LiteralControl = __BuildControl__control585()
-        Dim comboBox As RadComboBox
-        Dim trailingLiteral As LiteralControl
         Dim parser As IParserAccessor = div
-        parser.AddParsedSubObject(leadingLiteral)
-        comboBox = __BuildControlGridActionsComboBox()
-        parser.AddParsedSubObject(comboBox)
-        trailingLiteral = __BuildControl__control595()
-        parser.AddParsedSubObject(trailingLiteral)
+        parser.AddParsedSubObject(__BuildControl__control585())
+        parser.AddParsedSubObject(__BuildControlGridActionsComboBox())
+        parser.AddParsedSubObject(__BuildControl__control595())
         Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 147693, 1624, False})
         Return div
     End Function
