@@ -104,7 +104,7 @@ Partial Class passwords_shared_viewpasswords_aspx
         ctrl.UniqueName = "GenericField8URL1"
         ctrl.SortExpression = "GenericField8"
         ctrl.HeaderText = "Field 8"
-        ctrl.DataType = Global.System.Type.GetType("System.String")
+        ctrl.DataType = GetType(System.String)
         ctrl.AutoPostBackOnFilter = True
         ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
         ctrl.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
@@ -158,7 +158,7 @@ Partial Class passwords_shared_viewpasswords_aspx
         ctrl.UniqueName = "GenericField8URL2"
         ctrl.SortExpression = "GenericField8"
         ctrl.HeaderText = "Field 8"
-        ctrl.DataType = Global.System.Type.GetType("System.String")
+        ctrl.DataType = GetType(System.String)
         ctrl.AutoPostBackOnFilter = True
         ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
         Return ctrl
@@ -173,7 +173,7 @@ Partial Class passwords_shared_viewpasswords_aspx
         ctrl.UniqueName = "GenericField8Date"
         ctrl.SortExpression = "GenericField8"
         ctrl.HeaderText = "Field 8"
-        ctrl.DataType = Global.System.Type.GetType("System.DateTime")
+        ctrl.DataType = GetType(System.DateTime)
         ctrl.ConvertEmptyStringToNull = True
         ctrl.ItemStyle.Width = New System.Web.UI.WebControls.Unit(140, System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.HeaderStyle.Width = New System.Web.UI.WebControls.Unit(140, System.Web.UI.WebControls.UnitType.Pixel)
@@ -224,7 +224,7 @@ Partial Class passwords_shared_viewpasswords_aspx
         ctrl.UniqueName = "GenericField9"
         ctrl.SortExpression = "GenericField9"
         ctrl.HeaderText = "Field 9"
-        ctrl.DataType = Global.System.Type.GetType("System.String")
+        ctrl.DataType = GetType(System.String)
         ctrl.AutoPostBackOnFilter = True
         ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
         Return ctrl
@@ -334,7 +334,7 @@ Partial Class passwords_shared_viewpasswords_aspx
         ctrl.UniqueName = "GenericField9Password"
         ctrl.SortExpression = "GenericField9"
         ctrl.HeaderText = "Field 9"
-        ctrl.DataType = Global.System.Type.GetType("System.String")
+        ctrl.DataType = GetType(System.String)
         ctrl.AutoPostBackOnFilter = True
         ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
         Return ctrl
